@@ -1,0 +1,4 @@
+Partial Class day_movment
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -28,6 +28,14 @@ Partial Class g_mainform
         Me.FileMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.إعدادالبرنامجToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.إعداداتالفروعToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.عملنسخةاحتياطيةToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.استرجاعنسخةاحتياطيةToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.تغييرشكلفاتورةالمبيعاتToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.تنبيهاتالاشتراكاتToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.تحليلالضريبةوالإقرارالضريبيToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.دروستعليماستخدامالبرنامجToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator19 = New System.Windows.Forms.ToolStripSeparator()
         Me.وظائفأخرىToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator()
@@ -90,7 +98,7 @@ Partial Class g_mainform
         '
         'FileMenu
         '
-        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.إعدادالبرنامجToolStripMenuItem, Me.إعداداتالفروعToolStripMenuItem, Me.ToolStripSeparator19, Me.وظائفأخرىToolStripMenuItem, Me.ToolStripSeparator11, Me.تسجيلخروجToolStripMenuItem, Me.إنهاءالبرنامجToolStripMenuItem})
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.إعدادالبرنامجToolStripMenuItem, Me.إعداداتالفروعToolStripMenuItem, Me.ToolStripSeparator19, Me.وظائفأخرىToolStripMenuItem, Me.ToolStripSeparator11, Me.تسجيلخروجToolStripMenuItem, Me.إنهاءالبرنامجToolStripMenuItem, Me.عملنسخةاحتياطيةToolStripMenuItem, Me.استرجاعنسخةاحتياطيةToolStripMenuItem, Me.المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem, Me.تغييرشكلفاتورةالمبيعاتToolStripMenuItem, Me.معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem})
         Me.FileMenu.ImageTransparentColor = System.Drawing.SystemColors.ActiveBorder
         Me.FileMenu.Name = "FileMenu"
         Me.FileMenu.Size = New System.Drawing.Size(143, 20)
@@ -138,7 +146,7 @@ Partial Class g_mainform
         '
         'ViewMenu
         '
-        Me.ViewMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.الحساباتToolStripMenuItem, Me.ToolStripSeparator7, Me.كشفحسابToolStripMenuItem, Me.كشفحساببالأصنافToolStripMenuItem, Me.كشفحسابموردبالأصنافToolStripMenuItem})
+        Me.ViewMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.الحساباتToolStripMenuItem, Me.ToolStripSeparator7, Me.كشفحسابToolStripMenuItem, Me.كشفحساببالأصنافToolStripMenuItem, Me.كشفحسابموردبالأصنافToolStripMenuItem, Me.تنبيهاتالاشتراكاتToolStripMenuItem})
         Me.ViewMenu.Name = "ViewMenu"
         Me.ViewMenu.Size = New System.Drawing.Size(161, 20)
         Me.ViewMenu.Text = "الحسابات - العملاء - الموردين"
@@ -238,7 +246,7 @@ Partial Class g_mainform
         '
         'تقاريرإضافيةToolStripMenuItem
         '
-        Me.تقاريرإضافيةToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.تقريرالحركةاليوميةToolStripMenuItem, Me.ToolStripSeparator26, Me.كشفمديونياتالعملاءToolStripMenuItem, Me.كشفمديونياتالموردينToolStripMenuItem})
+        Me.تقاريرإضافيةToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.تقريرالحركةاليوميةToolStripMenuItem, Me.ToolStripSeparator26, Me.كشفمديونياتالعملاءToolStripMenuItem, Me.كشفمديونياتالموردينToolStripMenuItem, Me.تحليلالضريبةوالإقرارالضريبيToolStripMenuItem})
         Me.تقاريرإضافيةToolStripMenuItem.Name = "تقاريرإضافيةToolStripMenuItem"
         Me.تقاريرإضافيةToolStripMenuItem.Size = New System.Drawing.Size(84, 20)
         Me.تقاريرإضافيةToolStripMenuItem.Text = "تقارير إضافية"
@@ -266,9 +274,57 @@ Partial Class g_mainform
         Me.كشفمديونياتالموردينToolStripMenuItem.Size = New System.Drawing.Size(198, 22)
         Me.كشفمديونياتالموردينToolStripMenuItem.Text = "كشف مستحقات الموردين"
         '
+        'عملنسخةاحتياطيةToolStripMenuItem
+        '
+        Me.عملنسخةاحتياطيةToolStripMenuItem.Name = "عملنسخةاحتياطيةToolStripMenuItem"
+        Me.عملنسخةاحتياطيةToolStripMenuItem.Size = New System.Drawing.Size(290, 22)
+        Me.عملنسخةاحتياطيةToolStripMenuItem.Text = "عمل نسخة احتياطية"
+        '
+        'استرجاعنسخةاحتياطيةToolStripMenuItem
+        '
+        Me.استرجاعنسخةاحتياطيةToolStripMenuItem.Name = "استرجاعنسخةاحتياطيةToolStripMenuItem"
+        Me.استرجاعنسخةاحتياطيةToolStripMenuItem.Size = New System.Drawing.Size(290, 22)
+        Me.استرجاعنسخةاحتياطيةToolStripMenuItem.Text = "استرجاع نسخة احتياطية"
+        '
+        'المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem
+        '
+        Me.المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem.Name = "المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem"
+        Me.المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem.Size = New System.Drawing.Size(290, 22)
+        Me.المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem.Text = "المخزن الافتراضي والصندوق الافتراضي"
+        '
+        'تغييرشكلفاتورةالمبيعاتToolStripMenuItem
+        '
+        Me.تغييرشكلفاتورةالمبيعاتToolStripMenuItem.Name = "تغييرشكلفاتورةالمبيعاتToolStripMenuItem"
+        Me.تغييرشكلفاتورةالمبيعاتToolStripMenuItem.Size = New System.Drawing.Size(290, 22)
+        Me.تغييرشكلفاتورةالمبيعاتToolStripMenuItem.Text = "تغيير شكل فاتورة المبيعات"
+        '
+        'معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem
+        '
+        Me.معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem.Name = "معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem"
+        Me.معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem.Size = New System.Drawing.Size(290, 22)
+        Me.معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem.Text = "معالج إغلاق السنة المالية وترحيل الأرصدة"
+        '
+        'تنبيهاتالاشتراكاتToolStripMenuItem
+        '
+        Me.تنبيهاتالاشتراكاتToolStripMenuItem.Name = "تنبيهاتالاشتراكاتToolStripMenuItem"
+        Me.تنبيهاتالاشتراكاتToolStripMenuItem.Size = New System.Drawing.Size(290, 22)
+        Me.تنبيهاتالاشتراكاتToolStripMenuItem.Text = "تنبيهات الاشتراكات"
+        '
+        'تحليلالضريبةوالإقرارالضريبيToolStripMenuItem
+        '
+        Me.تحليلالضريبةوالإقرارالضريبيToolStripMenuItem.Name = "تحليلالضريبةوالإقرارالضريبيToolStripMenuItem"
+        Me.تحليلالضريبةوالإقرارالضريبيToolStripMenuItem.Size = New System.Drawing.Size(290, 22)
+        Me.تحليلالضريبةوالإقرارالضريبيToolStripMenuItem.Text = "تحليل الضريبة والإقرار الضريبي"
+        '
+        'دروستعليماستخدامالبرنامجToolStripMenuItem
+        '
+        Me.دروستعليماستخدامالبرنامجToolStripMenuItem.Name = "دروستعليماستخدامالبرنامجToolStripMenuItem"
+        Me.دروستعليماستخدامالبرنامجToolStripMenuItem.Size = New System.Drawing.Size(290, 22)
+        Me.دروستعليماستخدامالبرنامجToolStripMenuItem.Text = "دروس تعليم استخدام البرنامج"
+        '
         'مساعدةToolStripMenuItem
         '
-        Me.مساعدةToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.الدعمالفنيعبرالإنترنتToolStripMenuItem, Me.ToolStripSeparator16, Me.ToolStripSeparator18, Me.موقعالبرنامجToolStripMenuItem, Me.معلوماتالإتصالبناToolStripMenuItem, Me.ToolStripSeparator17, Me.حولالبرنامجToolStripMenuItem})
+        Me.مساعدةToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.الدعمالفنيعبرالإنترنتToolStripMenuItem, Me.ToolStripSeparator16, Me.ToolStripSeparator18, Me.موقعالبرنامجToolStripMenuItem, Me.معلوماتالإتصالبناToolStripMenuItem, Me.ToolStripSeparator17, Me.حولالبرنامجToolStripMenuItem, Me.دروستعليماستخدامالبرنامجToolStripMenuItem})
         Me.مساعدةToolStripMenuItem.Name = "مساعدةToolStripMenuItem"
         Me.مساعدةToolStripMenuItem.Size = New System.Drawing.Size(58, 20)
         Me.مساعدةToolStripMenuItem.Text = "مساعدة"
@@ -436,4 +492,12 @@ Partial Class g_mainform
     Friend WithEvents إعداداتالفروعToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents كشفحسابصندوقمنالحركاتToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents كشفحسابموردبالأصنافToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents عملنسخةاحتياطيةToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents استرجاعنسخةاحتياطيةToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents تغييرشكلفاتورةالمبيعاتToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents تنبيهاتالاشتراكاتToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents تحليلالضريبةوالإقرارالضريبيToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents دروستعليماستخدامالبرنامجToolStripMenuItem As ToolStripMenuItem
 End Class

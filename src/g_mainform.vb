@@ -100,18 +100,18 @@ Public Class g_mainform
         pass.ShowDialog()
     End Sub
 
-    Private Sub عملنسخةاحتياطيةToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub عملنسخةاحتياطيةToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles عملنسخةاحتياطيةToolStripMenuItem.Click
 
         backup.ShowDialog()
 
     End Sub
 
-    Private Sub المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles المخزنالافتراضيوالصندوقالافتراضيToolStripMenuItem.Click
 
         default_s_b.ShowDialog()
     End Sub
 
-    Private Sub استرجاعنسخةاحتياطيةToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub استرجاعنسخةاحتياطيةToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles استرجاعنسخةاحتياطيةToolStripMenuItem.Click
         restor.ShowDialog()
     End Sub
 
@@ -181,7 +181,7 @@ Public Class g_mainform
 
     End Sub
 
-    Private Sub تغييرشكلفاتورةالمبيعاتToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub تغييرشكلفاتورةالمبيعاتToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles تغييرشكلفاتورةالمبيعاتToolStripMenuItem.Click
         If u_level = "مستخدم" And u_a07 = False Then
             msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
             Exit Sub
@@ -354,7 +354,7 @@ Public Class g_mainform
         fo.Show()
     End Sub
 
-    Private Sub دروستعليماستخدامالبرنامجToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub دروستعليماستخدامالبرنامجToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles دروستعليماستخدامالبرنامجToolStripMenuItem.Click
         Dim fo As New gawla
         fo.MdiParent = Me
         fo.Show()
@@ -393,7 +393,7 @@ Public Class g_mainform
         contorolform.Show()
     End Sub
 
-    Private Sub تحليلالضريبةوالإقرارالضريبيToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub تحليلالضريبةوالإقرارالضريبيToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles تحليلالضريبةوالإقرارالضريبيToolStripMenuItem.Click
         If u_level = "مستخدم" And u_f31 = False Then
             msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
             Exit Sub
@@ -410,7 +410,7 @@ Public Class g_mainform
         all_tax.date_to.Text = CDate(Date.DaysInMonth(Date.Now.Year, Date.Now.Month) & "/" & DateAndTime.Month(Date.Today).ToString.PadLeft(2, "0") & "/" & DateAndTime.Year(Date.Today))
     End Sub
 
-    Private Sub معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem.Click
         If u_level = "مستخدم" And u_k01 = False Then
             msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
             Exit Sub
@@ -689,5 +689,15 @@ Public Class g_mainform
         ' "Moared" in A_M is the only thing that separates this entry from the customer item-level
         ' one. Both use the same kashf_h form with "detail".
         kashf_h.A_M.Text = "Moared"
+    End Sub
+    Private Sub تنبيهاتالاشتراكاتToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles تنبيهاتالاشتراكاتToolStripMenuItem.Click
+        If u_level = "مستخدم" And u_eshtrak = False Then
+            msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+            Exit Sub
+
+        End If
+        Dim fo As New All_Attention
+        fo.MdiParent = Me
+        fo.Show()
     End Sub
 End Class

@@ -262,7 +262,7 @@ Public Class pass
                     u_view_t = CBool(rea("view_t").ToString)
                     u_view_shad = CBool(rea("view_shad").ToString)
                     u_eshtrak = CBool(rea("eshtrak").ToString)
-                    If u_level = "مسئول" Then
+                    If u_level = "مسؤول" Then
                         reph_view = True
                     Else
                         reph_view = CBool(rea("reph_view").ToString)
@@ -434,7 +434,7 @@ Public Class pass
                 regest.ShowDialog()
                 loc.Close()
                 g_mainform.Show()
-                g_mainform.Text = g_mainform.Text + " : " + "الفرع الحالي : " + Branche_Name.Text + " : " + "المخزن الحالي : " + default_stor.Text + " --- " + "السنة المالية : " + yr_in.Text
+                g_mainform.Text = g_mainform.Text.Split(New String() {" : الفرع الحالي : "}, StringSplitOptions.None)(0) + " : " + "الفرع الحالي : " + Branche_Name.Text + " : " + "المخزن الحالي : " + default_stor.Text + " --- " + "السنة المالية : " + yr_in.Text
                 g_mainform.c_user.Text = " المستخدم الحالي : " + My.Settings.user_in
                 g_mainform.c_now.Text = " تاريخ اليوم : " & Date.Today
                 g_mainform.c_branch.Text = " -- المخزن الحالي : " + default_stor.Text

@@ -268,16 +268,19 @@ Partial Class All_Attention
         '
         'oto
         '
+        Me.oto.Tag = "sf_sale_oto"
         Me.oto.Text = "oto_sub"
         Me.oto.Width = 0
         '
         'sf_total
         '
+        Me.sf_total.Tag = "sf_total"
         Me.sf_total.Text = "المبلغ"
         Me.sf_total.Width = 80
         '
         'SubscriptionAttentionAmount
         '
+        Me.SubscriptionAttentionAmount.Tag = "SubscriptionAttentionAmount"
         Me.SubscriptionAttentionAmount.Text = "قيمة التجديد"
         Me.SubscriptionAttentionAmount.Width = 120
         '

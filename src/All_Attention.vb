@@ -186,7 +186,7 @@ Public Class All_Attention
             ss.ac_mobil.Text = ListView1.SelectedItems(0).SubItems(4).Text
             ss.fs_code.Text = ListView1.SelectedItems(0).SubItems(5).Text
             ss.sf_k_name.Text = ListView1.SelectedItems(0).SubItems(6).Text
-            ss.SubscriptionDateTo.Text = ListView1.SelectedItems(0).SubItems(7).Text
+            ss.SubscriptionDateFrom.Text = ListView1.SelectedItems(0).SubItems(7).Text
             ss.SubscriptionDateTo.Text = ListView1.SelectedItems(0).SubItems(8).Text
             ss.stu.Text = ListView1.SelectedItems(0).SubItems(9).Text
             ss.betdayes.Text = ListView1.SelectedItems(0).SubItems(10).Text

@@ -16,6 +16,7 @@ Public Class Eshtrak
 
         Dim Mydata As New sendsms()
         Mydata.txtNumbers.Text = ac_mobil.Text
+        Mydata.Show()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

@@ -87,10 +87,9 @@ Partial Public Class GeneralProps
 
     ''' <summary>
     ''' Module-level Dim makes these Private to the form, so only this partial class can use them.
-    ''' Both start as Nothing, and any member access before they are assigned throws a
-    ''' NullReferenceException.
+    ''' DataSet1 is created with the form; DSetL (unused) starts as Nothing.
     ''' </summary>
-    Dim DataSet1 As DataSet
+    Dim DataSet1 As New DataSet
     Dim DSetL As DataSet
 
 End Class

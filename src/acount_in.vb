@@ -134,15 +134,16 @@ Public Class acount_in
     Private Sub ListView1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ListView1.KeyPress
         If e.KeyChar = ChrW(13) Then
             Call in_ac()
+            Me.Close()
         End If
-        Me.Close()
     End Sub
     Sub in_ac()
 
         If (ListView1.SelectedItems.Count > 0) Then
             Me.DialogResult = DialogResult.OK
             ' frms.Text names the calling screen. Callers not listed here, such as mezan and
-            ' kashf_h_ac, get nothing written back, yet DialogResult is still OK.
+            ' kashf_h_ac, get nothing written back, yet DialogResult is still OK. GeneralProps's
+            ' default-account pickers pass the name of their code box; the name goes into <box>_t.
             If frms.Text = "sarf" Then
                 sarf.ac_code.Text = ListView1.SelectedItems(0).SubItems(2).Text
                 sarf.ac_name.Text = ListView1.SelectedItems(0).SubItems(3).Text
@@ -164,6 +165,15 @@ Public Class acount_in
             ElseIf frms.Text = "kashf_h_box" Then
                 kashf_h_Box.ac_code.Text = ListView1.SelectedItems(0).SubItems(2).Text
                 kashf_h_Box.ac_name.Text = ListView1.SelectedItems(0).SubItems(3).Text
+            ElseIf frms.Text = "all_tax1" Then
+                all_tax.ac_code0.Text = ListView1.SelectedItems(0).SubItems(2).Text
+                all_tax.ac_name0.Text = ListView1.SelectedItems(0).SubItems(3).Text
+            ElseIf frms.Text = "all_f_sale" Then
+                users_move.ac_code0.Text = ListView1.SelectedItems(0).SubItems(2).Text
+                users_move.ac_name0.Text = ListView1.SelectedItems(0).SubItems(3).Text
+            ElseIf frms.Text = "nakd01" Or frms.Text = "re_s_nakd" Or frms.Text = "nakd_purch01" Or frms.Text = "re_p_nakd" Or frms.Text = "a07" Then
+                GeneralProps.Controls.Find(frms.Text, True)(0).Text = ListView1.SelectedItems(0).SubItems(2).Text
+                GeneralProps.Controls.Find(frms.Text & "_t", True)(0).Text = ListView1.SelectedItems(0).SubItems(3).Text
             End If
         End If
     End Sub

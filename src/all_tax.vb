@@ -341,8 +341,9 @@ Public Class all_tax
         Dim date_tString As String = Format((date_t), "MM/dd/yyyy")
 
         strSearch = strSearch + "fs_date >='" & date_fString & "' and  fs_date <='" & date_tString & "'"
-        ' Values are inlined into the filter, so single quotes are doubled.
-        strSearch = strSearch + " and branch_id like '%" & branch_id0.Text.Replace("'", "''") & "%'"
+        ' Values are inlined into the filter, so single quotes are doubled. An empty branch matches
+        ' every branch and a chosen one exactly, as in fill_all_tax.
+        strSearch = strSearch + If(branch_id0.Text = "", " and branch_id like '%%'", " and branch_id ='" & branch_id0.Text.Replace("'", "''") & "'")
 
         strSearch = strSearch + " and ac_code like '%" & ac_code0.Text.Replace("'", "''") & "%'"
         strSearch = strSearch + " and ex like '%" & ex0.Text.Replace("'", "''") & "%'"

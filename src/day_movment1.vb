@@ -21,9 +21,9 @@ Partial Public Class day_movment
         Dim d As Date = CDate(date_from.Text)
         ' The date is rewritten as MM/dd/yyyy so the filter text has one fixed layout whatever the
         ' display culture is.
-        Dim f_date As String = Format(d, "MM/dd/yyyy")
+        Dim f_date As String = Strings.Format(d, "MM/dd/yyyy")
         Dim dd As Date = CDate(date_to.Text)
-        Dim t_date As String = Format(dd, "MM/dd/yyyy")
+        Dim t_date As String = Strings.Format(dd, "MM/dd/yyyy")
 
         ' When General_u_fasl is set, the opening balance counts only rows of curnt_year before
         ' the start date. Otherwise it counts every earlier row.

@@ -5,7 +5,7 @@ Imports System.Linq
 
 Public Class kashf_h
     ''' <summary>
-    ''' Shared by all print methods. print_list reassigns it from scratch on each call.
+    ''' Used by print_list, which reassigns it from scratch on each call.
     ''' </summary>
     Private strQ As String = String.Empty
 
@@ -340,9 +340,9 @@ Public Class kashf_h
             strSQL &= " where f_sale.fs_date >=@from_d and  f_sale.fs_date <=@to_d"
             strSQL &= " and f_sale.ac_code=@ac_code"
             If General_u_fasl = "True" Then
-                strQ = strQ & " and yr ='" & curnt_year & "'"
+                strSQL = strSQL & " and f_sale.yr ='" & curnt_year & "'"
             End If
-            strQ = strQ & " and branch_id ='" & c_Branch_Id & "'"
+            strSQL = strSQL & " and f_sale.branch_id ='" & c_Branch_Id & "'"
 
             strSQL = strSQL & " ORDER BY  f_sale.fs_date "
             'SQL
@@ -390,10 +390,10 @@ Public Class kashf_h
             Rpt.sf_total.DataBindings.Add(binding9)
 
 
-            Dim bindingx As New XRBinding("Text", ds1, "kashf.wasf")
+            Dim bindingx As New XRBinding("Text", ds1, "inv.wasf")
             Rpt.wasf.DataBindings.Add(bindingx)
 
-            Dim binding0 As New XRBinding("Text", ds1, "kashf.sf_total")
+            Dim binding0 As New XRBinding("Text", ds1, "inv.sf_total")
             Rpt.s1.DataBindings.Add(binding0)
 
             Rpt.PrinterName = u_invoice_printer
@@ -450,9 +450,9 @@ Public Class kashf_h
             strSQL &= " where f_purch.fs_date >=@from_d and  f_purch.fs_date <=@to_d"
             strSQL &= " and f_purch.ac_code=@ac_code"
             If General_u_fasl = "True" Then
-                strQ = strQ & " and yr ='" & curnt_year & "'"
+                strSQL = strSQL & " and f_purch.yr ='" & curnt_year & "'"
             End If
-            strQ = strQ & " and branch_id ='" & c_Branch_Id & "'"
+            strSQL = strSQL & " and f_purch.branch_id ='" & c_Branch_Id & "'"
 
             strSQL = strSQL & " ORDER BY  f_purch.fs_date "
             'SQL
@@ -499,10 +499,10 @@ Public Class kashf_h
             Rpt.sf_total.DataBindings.Add(binding9)
 
 
-            Dim bindingx As New XRBinding("Text", ds1, "kashf.wasf")
+            Dim bindingx As New XRBinding("Text", ds1, "inv.wasf")
             Rpt.wasf.DataBindings.Add(bindingx)
 
-            Dim binding0 As New XRBinding("Text", ds1, "kashf.sf_total")
+            Dim binding0 As New XRBinding("Text", ds1, "inv.sf_total")
             Rpt.s1.DataBindings.Add(binding0)
 
             Rpt.PrinterName = u_invoice_printer

@@ -121,7 +121,7 @@ Public Class kashf_h_Box
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         ' Both values are set before ShowDialog, so the dialog has them when it opens.
         acount_in.frms.Text = "kashf_h_box"
-        acount_in.ac_kind.Text = ac_kind.Text
+        acount_in.s2.Text = ac_kind.Text
         acount_in.ShowDialog()
         acount_in.s1.Focus()
     End Sub

@@ -1,8 +1,10 @@
 ''' <summary>
 ''' Note dialog. The hidden hala, tbl_kind and id_ky boxes are never visible, so the caller must
-''' fill them before showing the form; hala picks insert or update.
+''' fill them before showing the form; hala picks insert or update, and an update also needs the
+''' note's key in n_oto.
 ''' </summary>
 Public Class w_note
+    Public n_oto As String
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Me.Close()
     End Sub
@@ -52,6 +54,9 @@ Public Class w_note
 
                 Dim cmd As SqlClient.SqlCommand
                 cmd = New SqlClient.SqlCommand(UpdateCmd, Conn)
+                cmd.Parameters.Add("@tbl_kind", SqlDbType.NVarChar).Value = tbl_kind.Text
+                cmd.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky.Text
+                cmd.Parameters.Add("@n_oto", SqlDbType.Int).Value = n_oto
                 cmd.Parameters.Add("@n_datetime", SqlDbType.DateTime).Value = Date.Now
                 cmd.Parameters.Add("@nots", SqlDbType.NVarChar).Value = nots.Text
                 cmd.Parameters.Add("@emplo_name", SqlDbType.NVarChar).Value = My.Settings.user_in
@@ -62,6 +67,7 @@ Public Class w_note
                     msgbox_save2n("تم التعديل على الملاحظة بنجاح")
                     Me.Close()
                 End If
+                Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()

@@ -239,10 +239,11 @@ Public Class wizard01
 
             For c As Integer = 0 To dsf.Tables(0).Rows.Count - 1
 
-                Dim frist As String = "INSERT INTO user_year (U_username,yr)values (@U_username,@yr)"
+                Dim frist As String = "INSERT INTO user_year (User_ID,U_username,yr)values (@User_ID,@U_username,@yr)"
                 Dim cmddx As New SqlClient.SqlCommand(frist, Conn)
                 Conn.Open()
 
+                cmddx.Parameters.Add("@User_ID", SqlDbType.Int).Value = dsf.Tables(0).Rows(c).Item("User_ID")
                 cmddx.Parameters.Add("@U_username", SqlDbType.NVarChar).Value = dsf.Tables(0).Rows(c).Item("U_username").ToString()
                 cmddx.Parameters.Add("@yr", SqlDbType.Int).Value = Me.n_year.Text
 

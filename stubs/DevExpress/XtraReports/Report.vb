@@ -65,6 +65,18 @@ Namespace DevExpress.XtraReports.UI
             RaiseEvent BeforePrint(Me, e)
         End Sub
 
+        ''' <summary>The band or control of that Name, or Nothing.</summary>
+        Public Function FindControl(name As String, ignoreCase As Boolean) As XRControl
+            Dim cmp = If(ignoreCase, StringComparison.OrdinalIgnoreCase, StringComparison.Ordinal)
+            For Each b In Bands
+                If String.Equals(b.Name, name, cmp) Then Return b
+                For Each c In b.Controls
+                    If String.Equals(c.Name, name, cmp) Then Return c
+                Next
+            Next
+            Return Nothing
+        End Function
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

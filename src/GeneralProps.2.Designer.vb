@@ -8,6 +8,7 @@ Partial Class GeneralProps
     Friend WithEvents Button8 As Button
     Friend WithEvents Button9 As Button
     Friend WithEvents Button10 As Button
+    Friend WithEvents Button2 As Button
     Friend WithEvents box_list As ListView
     Friend WithEvents ColumnHeader1 As ColumnHeader
     Friend WithEvents a2 As TextBox

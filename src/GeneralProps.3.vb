@@ -144,7 +144,7 @@ Partial Public Class GeneralProps
     End Sub
 
 
-    Private Sub props_Load(sender As Object, e As EventArgs)
+    Private Sub props_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         box_list_fill()
         users_list_fill()
         units_list_fill()
@@ -255,7 +255,7 @@ Partial Public Class GeneralProps
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Only users at level مستخدم are checked against their permission flag. Every other level
         ' passes.
         If u_level = "مستخدم" And u_a04 = False Then
@@ -524,5 +524,170 @@ Partial Public Class GeneralProps
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Remove the deleted user's rows (by User_ID, as userscontrol keeps them) from its lists.
+    ''' </summary>
+    Sub Dll_user_year()
+        Dll_user_rows("user_year")
+    End Sub
+    Sub Dll_UserBarnch()
+        Dll_user_rows("UserBarnch")
+    End Sub
+    Sub Dll_UserBox()
+        Dll_user_rows("UserBox")
+    End Sub
+    Sub Dll_UserStor()
+        Dll_user_rows("UserStor")
+    End Sub
+    Private Sub Dll_user_rows(tbl As String)
+        Try
+            Dim cmd As New SqlCommand("DELETE FROM " & tbl & " WHERE User_ID=@User_ID", Conn)
+            cmd.Parameters.Add("@User_ID", SqlDbType.NVarChar).Value = User_ID.Text
+            Conn.Open()
+            cmd.ExecuteNonQuery()
+            Conn.Close()
+        Catch ex As Exception
+            Conn.Close()
+        End Try
+    End Sub
+
+    ' New user: userscontrol in its "new" mode with the next User_ID.
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        If u_level = "مستخدم" And u_a09 = False Then
+            msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+            Exit Sub
+        End If
+        userscontrol.Show()
+        userscontrol.hala.Text = "new"
+        userscontrol.hala2.Text = "جديد"
+        userscontrol.maxid_User()
+    End Sub
+
+    ' Edit user: userscontrol bound to the selected users row (a3 holds its oto).
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        If u_level = "مستخدم" And u_a09 = False Then
+            msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+            Exit Sub
+        End If
+        If String.IsNullOrEmpty(a3.Text) Then
+            msgbox_f0("يرجى اختيار مستخدم للتعديل عليه ")
+            Exit Sub
+        End If
+        userscontrol.Show()
+        userscontrol.hala.Text = "edit"
+        userscontrol.hala2.Text = "تعديل"
+        ' userscontrol saves an edit WHERE U_username, so the name is shown but cannot be changed.
+        userscontrol.U_username.Enabled = False
+        SQLstr_users = "SELECT * FROM users WHERE oto=" & Val(a3.Text)
+        userscontrol.t_Open_users()
+    End Sub
+
+    ' User activity (the audit list).
+    Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
+        users_move.Show()
+    End Sub
+
+    ' Load the logo from a picture file into Pic1 and so into General_logo.
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        ofd.Filter = "Images|*.jpg;*.jpeg;*.png;*.bmp;*.gif"
+        ofd.FileName = ""
+        If ofd.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Pic1.Image = Image.FromFile(ofd.FileName)
+        Pic1.DataBindings("Image").WriteValue()
+    End Sub
+
+    ' Clear the logo.
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
+        Pic1.Image = Nothing
+        Pic1.DataBindings("Image").WriteValue()
+    End Sub
+
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        Me.Close()
+    End Sub
+
+    ' Backup folder (General_bak).
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        Dim fbd As New FolderBrowserDialog
+        fbd.SelectedPath = bak.Text
+        If fbd.ShowDialog() = DialogResult.OK Then bak.Text = fbd.SelectedPath
+    End Sub
+
+    ' Default-account pickers: frms names the code box; acount_in.in_ac fills it and <box>_t.
+    Private Sub pick_account(frm As String, kind As String)
+        acount_in.frms.Text = frm
+        acount_in.s2.Text = kind
+        acount_in.s1.Text = ""
+        acount_in.fill_all_acounts()
+        acount_in.ShowDialog()
+    End Sub
+    Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
+        pick_account("nakd01", "")
+    End Sub
+    Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
+        pick_account("re_s_nakd", "")
+    End Sub
+    Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
+        pick_account("nakd_purch01", "")
+    End Sub
+    Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
+        pick_account("re_p_nakd", "")
+    End Sub
+    Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
+        pick_account("a07", "صندوق")
+    End Sub
+
+    ''' <summary>
+    ''' The item text is the unit's oto, which edit and delete use.
+    ''' </summary>
+    Private Sub units_list_SelectedIndexChanged(sender As Object, e As EventArgs) Handles units_list.SelectedIndexChanged
+        If units_list.SelectedItems.Count > 0 Then
+            a4.Text = units_list.SelectedItems(0).Text
+        End If
+    End Sub
+
+    ' New unit.
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        ad_units.Show()
+        ad_units.hala.Text = "new"
+        ad_units.hala2.Text = "جديد"
+    End Sub
+
+    ' Rename the selected unit.
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        If String.IsNullOrEmpty(a4.Text) Then
+            msgbox_f0("يرجى اختيار وحدة للتعديل عليها ")
+            Exit Sub
+        End If
+        ad_units.Show()
+        ad_units.hala.Text = "edit"
+        ad_units.hala2.Text = "تعديل"
+        ad_units.oto.Text = a4.Text
+        ad_units.unit_name.Text = NZ(LookupValue("unit_name", "units", "oto=@p0", a4.Text))
+    End Sub
+
+    ' Delete the selected unit.
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        If String.IsNullOrEmpty(a4.Text) Then
+            msgbox_f0("يرجى اختيار وحدة للحذف ")
+            Exit Sub
+        End If
+        msgbox_30("هل أنت متأكد من هذا الإجراء")
+        If msgbox_3.DialogResult <> Windows.Forms.DialogResult.Yes Then Exit Sub
+        Try
+            Dim cmd As New SqlCommand("DELETE FROM units WHERE oto=@oto", Conn)
+            cmd.Parameters.AddWithValue("@oto", a4.Text)
+            Conn.Open()
+            cmd.ExecuteNonQuery()
+            Conn.Close()
+            msgbox_f0("تم حذف الوحدة التي اخترتها")
+            a4.Text = ""
+            units_list_fill()
+        Catch ex As Exception
+            msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى " &
+            "An unknown error occurred while storing the data. Please check and try again ")
+            Conn.Close()
+        End Try
+    End Sub
 
 End Class

@@ -22,6 +22,7 @@ Partial Class GeneralProps
         Me.Button8 = New System.Windows.Forms.Button()
         Me.Button9 = New System.Windows.Forms.Button()
         Me.Button10 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
         Me.box_list = New System.Windows.Forms.ListView()
         Me.ColumnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
@@ -365,6 +366,26 @@ Partial Class GeneralProps
         Me.Button10.Text = "حذف"
         Me.Button10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Button10.UseVisualStyleBackColor = False
+        '
+        'Button2
+        '
+        Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
+        Me.Button2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button2.FlatAppearance.BorderColor = System.Drawing.Color.Silver
+        Me.Button2.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(68, Byte), Integer))
+        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button2.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button2.ImageIndex = 1
+        Me.Button2.ImageList = Me.ImageList3
+        Me.Button2.Location = New System.Drawing.Point(701, 152)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(113, 39)
+        Me.Button2.TabIndex = 80
+        Me.Button2.Text = "مخزن جديد"
+        Me.Button2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button2.UseVisualStyleBackColor = False
         '
         'box_list
         '
@@ -1001,6 +1022,7 @@ Partial Class GeneralProps
         Me.NavigationPage2.Controls.Add(Me.box_list)
         Me.NavigationPage2.Controls.Add(Me.Button9)
         Me.NavigationPage2.Controls.Add(Me.Button10)
+        Me.NavigationPage2.Controls.Add(Me.Button2)
         Me.NavigationPage2.Controls.Add(Me.a2)
         Me.NavigationPage2.ImageOptions.SvgImage = CType(resources.GetObject("NavigationPage2.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
         Me.NavigationPage2.Name = "NavigationPage2"

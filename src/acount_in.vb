@@ -168,9 +168,6 @@ Public Class acount_in
             ElseIf frms.Text = "all_tax1" Then
                 all_tax.ac_code0.Text = ListView1.SelectedItems(0).SubItems(2).Text
                 all_tax.ac_name0.Text = ListView1.SelectedItems(0).SubItems(3).Text
-            ElseIf frms.Text = "all_f_sale" Then
-                users_move.ac_code0.Text = ListView1.SelectedItems(0).SubItems(2).Text
-                users_move.ac_name0.Text = ListView1.SelectedItems(0).SubItems(3).Text
             ElseIf frms.Text = "nakd01" Or frms.Text = "re_s_nakd" Or frms.Text = "nakd_purch01" Or frms.Text = "re_p_nakd" Or frms.Text = "a07" Then
                 GeneralProps.Controls.Find(frms.Text, True)(0).Text = ListView1.SelectedItems(0).SubItems(2).Text
                 GeneralProps.Controls.Find(frms.Text & "_t", True)(0).Text = ListView1.SelectedItems(0).SubItems(3).Text

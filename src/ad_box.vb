@@ -77,7 +77,7 @@ Public Class ad_box
 			msgbox_f0("لا يمكن ترك اسم الصندوق فارغا ")
 			Exit Sub
 		End If
-		' Blank balances become 0 so the Decimal and Int parameters get a number.
+		' Blank balances become 0 so the Decimal parameters get a number.
 		If String.IsNullOrEmpty(Me.ac_maden.Text) Then Me.ac_maden.Text = 0
 		If String.IsNullOrEmpty(Me.ac_dayen.Text) Then Me.ac_dayen.Text = 0
 
@@ -109,8 +109,8 @@ Public Class ad_box
 				cmd.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = Me.box_name.Text
 				cmd.Parameters.Add("@ac_grop", SqlDbType.NVarChar).Value = ""
 
-				cmd.Parameters.Add("@ac_maden", SqlDbType.Int).Value = Me.ac_maden.Text
-				cmd.Parameters.Add("@ac_dayen", SqlDbType.Int).Value = Me.ac_dayen.Text
+				cmd.Parameters.Add("@ac_maden", SqlDbType.Decimal).Value = Me.ac_maden.Text
+				cmd.Parameters.Add("@ac_dayen", SqlDbType.Decimal).Value = Me.ac_dayen.Text
 				cmd.Parameters.Add("@ac_r_date", SqlDbType.Date).Value = Me.ac_r_date.Text
 
 				cmd.Parameters.Add("@ac_adress", SqlDbType.NVarChar).Value = ""

@@ -122,7 +122,7 @@ Public Class all_boxes
                 Dim code(9) As String
                 code(0) = CStr(i + 1)
                 code(1) = r("id_ky").ToString
-                code(2) = If(IsDate(r("s_date").ToString), Format(CDate(r("s_date").ToString), "dd/MM/yyyy"), "")
+                code(2) = If(IsDate(r("s_date")), Format(CDate(r("s_date")), "dd/MM/yyyy"), "")
                 code(3) = r("ss_kind").ToString
                 code(4) = r("s_code").ToString
                 code(5) = r("amount0").ToString

@@ -173,6 +173,7 @@ Public Class all_branches
             brancheProp.hala2.Text = "عرض "
             brancheProp.oto.Text = oto.Text
             brancheProp.Show()
+            SQLstr_branches = "SELECT * FROM Branche_props WHERE oto='" & SqlStringLiteral(oto.Text) & "'"
             brancheProp.t_Open_Branche_props()
 
         End If

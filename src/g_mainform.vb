@@ -229,7 +229,7 @@ Public Class g_mainform
         kashf_h.Show()
         kashf_h.from_date.Text = CDate("01/" & DateAndTime.Month(Date.Today).ToString.PadLeft(2, "0") & "/" & DateAndTime.Year(Date.Today))
         kashf_h.to_date.Text = Date.Today
-        ' A_M is not set here. Only the supplier item-level entry sets it.
+        kashf_h.A_M.Text = ""
         kashf_h.report_kind.Text = "detail"
     End Sub
 

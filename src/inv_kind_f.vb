@@ -20,7 +20,8 @@ Public Class inv_kind_f
             Conn.Open()
             cmd.ExecuteNonQuery()
             Conn.Close()
-            GlobalVariables.inv_kind = list2.SelectedItems(0).Text
+            ' inv_kind is the sales-invoice template; other kinds are reloaded by Button1.
+            If Convert.ToString(list1.SelectedItem) = "فاتورة مبيعات" Then GlobalVariables.inv_kind = list2.SelectedItems(0).Text
 
         Catch ex As Exception
             ' Conn is shared, so it is closed here; otherwise the next Open call would throw.

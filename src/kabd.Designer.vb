@@ -320,6 +320,7 @@ Partial Class kabd
         'c_fs_date
         '
         Me.c_fs_date.HeaderText = "التاريخ"
+        Me.c_fs_date.DefaultCellStyle.Format = "dd/MM/yyyy"
         Me.c_fs_date.Name = "fs_date"
         Me.c_fs_date.ReadOnly = True
         '

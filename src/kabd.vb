@@ -69,8 +69,8 @@ Public Class kabd
         Dim r As DataRow = ds.Tables("kabd").Rows(0)
         oto.Text = r("oto").ToString
         s_code.Text = r("s_code").ToString
-        If IsDate(r("s_date").ToString) Then s_date.EditValue = CDate(r("s_date").ToString)
-        If IsDate(r("s_time").ToString) Then s_time.EditValue = CDate(r("s_time").ToString)
+        If IsDate(r("s_date")) Then s_date.EditValue = CDate(r("s_date"))
+        If IsDate(r("s_time")) Then s_time.EditValue = CDate(r("s_time"))
         ac_code.Text = r("ac_code").ToString
         ac_name.Text = r("ac_name").ToString
         box_name.Text = r("box_name").ToString
@@ -85,8 +85,8 @@ Public Class kabd
         da2.Fill(ds, "sub")
         dg.Rows.Clear()
         For Each l As DataRow In ds.Tables("sub").Rows
-            Dim fs_date As String = ""
-            If IsDate(l("fs_date").ToString) Then fs_date = Format(CDate(l("fs_date").ToString), "dd/MM/yyyy")
+            Dim fs_date As Object = Nothing
+            If IsDate(l("fs_date")) Then fs_date = CDate(l("fs_date"))
             dg.Rows.Add(l("f_id_ky").ToString, l("fs_code").ToString, fs_date, l("fs_ref").ToString,
                         l("fs_safi_a").ToString, l("fs_madfo").ToString, l("fs_baki").ToString, l("amount0").ToString)
         Next
@@ -138,7 +138,7 @@ Public Class kabd
         Dim da As New SqlDataAdapter(sql, Conn)
         da.SelectCommand.Parameters.AddWithValue("@ac_code", ac_code.Text)
         da.SelectCommand.Parameters.Add("@branch_id", SqlDbType.Int).Value = c_Branch_Id
-        da.SelectCommand.Parameters.AddWithValue("@fs_code", fs_code_0.Text)
+        da.SelectCommand.Parameters.Add("@fs_code", SqlDbType.Int).Value = CInt(Val(fs_code_0.Text))
         Dim dt As New DataTable
         da.Fill(dt)
         Dim added As Integer = 0
@@ -152,8 +152,8 @@ Public Class kabd
             Dim before As Decimal = paid_before(f_id)
             Dim baki As Decimal = CDec(NZ(r("fs_baki"))) - before
             If baki <= 0 Then Continue For
-            Dim fs_date As String = ""
-            If IsDate(r("fs_date").ToString) Then fs_date = Format(CDate(r("fs_date").ToString), "dd/MM/yyyy")
+            Dim fs_date As Object = Nothing
+            If IsDate(r("fs_date")) Then fs_date = CDate(r("fs_date"))
             dg.Rows.Add(f_id, r("fs_code").ToString, fs_date, r("fs_ref").ToString, CDec(NZ(r("fs_safi_a"))),
                         CDec(NZ(r("fs_madfo"))) + before, baki, baki)
             added += 1
@@ -291,7 +291,7 @@ Public Class kabd
     Private Sub add_params(ByVal cmd As SqlCommand)
         cmd.Parameters.Add("@s_code", SqlDbType.Int).Value = CInt(Val(s_code.Text))
         cmd.Parameters.Add("@s_date", SqlDbType.DateTime).Value = CDate(s_date.EditValue).Date
-        cmd.Parameters.Add("@s_time", SqlDbType.NVarChar).Value = If(IsDate(s_time.EditValue), Format(CDate(s_time.EditValue), "HH:mm:ss"), "")
+        cmd.Parameters.Add("@s_time", SqlDbType.DateTime).Value = If(IsDate(s_time.EditValue), CObj(CDate(s_time.EditValue)), DBNull.Value)
         cmd.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = ac_code.Text
         cmd.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = ac_name.Text
         cmd.Parameters.Add("@box_name", SqlDbType.NVarChar).Value = box_name.Text
@@ -313,7 +313,7 @@ Public Class kabd
             Dim cmd As New SqlCommand("INSERT INTO sub_kabd (k_id_ky,f_id_ky,fs_code,fs_date,fs_ref,fs_safi_a,fs_madfo,fs_baki,amount0) values (@k_id_ky,@f_id_ky,@fs_code,@fs_date,@fs_ref,@fs_safi_a,@fs_madfo,@fs_baki,@amount0)", Conn)
             cmd.Parameters.Add("@k_id_ky", SqlDbType.NVarChar).Value = id_ky.Text
             cmd.Parameters.Add("@f_id_ky", SqlDbType.NVarChar).Value = g.Cells("f_id_ky").Value.ToString
-            cmd.Parameters.Add("@fs_code", SqlDbType.NVarChar).Value = g.Cells("fs_code").Value.ToString
+            cmd.Parameters.Add("@fs_code", SqlDbType.Int).Value = CInt(Val(g.Cells("fs_code").Value))
             If IsDate(g.Cells("fs_date").Value) Then
                 cmd.Parameters.Add("@fs_date", SqlDbType.DateTime).Value = CDate(g.Cells("fs_date").Value)
             Else
@@ -394,16 +394,16 @@ Public Class kabd
             Dim ds As New DataSet
             Dim t As DataTable = ds.Tables.Add("sub")
             For Each c As String In {"fs_code", "fs_date", "fs_ref", "fs_safi_a", "fs_madfo", "fs_baki"}
-                t.Columns.Add(c)
+                t.Columns.Add(c, If(c = "fs_date", GetType(Date), GetType(String)))
             Next
             For Each g As DataGridViewRow In dg.Rows
-                t.Rows.Add(g.Cells("fs_code").Value, g.Cells("fs_date").Value, g.Cells("fs_ref").Value,
+                t.Rows.Add(g.Cells("fs_code").Value, If(IsDate(g.Cells("fs_date").Value), g.Cells("fs_date").Value, DBNull.Value), g.Cells("fs_ref").Value,
                            g.Cells("fs_safi_a").Value, g.Cells("fs_madfo").Value, g.Cells("fs_baki").Value)
             Next
             rpt.DataSource = ds
             rpt.DataMember = "sub"
             rpt.fs_code.DataBindings.Add(New XRBinding("Text", ds, "sub.fs_code"))
-            rpt.fs_date.DataBindings.Add(New XRBinding("Text", ds, "sub.fs_date"))
+            rpt.fs_date.DataBindings.Add(New XRBinding("Text", ds, "sub.fs_date", "{0:dd'/'MM'/'yyyy}"))
             rpt.fs_ref.DataBindings.Add(New XRBinding("Text", ds, "sub.fs_ref"))
             rpt.fs_safi_a.DataBindings.Add(New XRBinding("Text", ds, "sub.fs_safi_a"))
             rpt.fs_madfo.DataBindings.Add(New XRBinding("Text", ds, "sub.fs_madfo"))

@@ -65,8 +65,8 @@ Public Class sarf
         Dim r As DataRow = dt.Rows(0)
         oto.Text = r("oto").ToString
         s_code.Text = r("s_code").ToString
-        If IsDate(r("s_date").ToString) Then s_date.EditValue = CDate(r("s_date").ToString)
-        If IsDate(r("s_time").ToString) Then s_time.EditValue = CDate(r("s_time").ToString)
+        If IsDate(r("s_date")) Then s_date.EditValue = CDate(r("s_date"))
+        If IsDate(r("s_time")) Then s_time.EditValue = CDate(r("s_time"))
         ac_code.Text = r("ac_code").ToString
         ac_name.Text = r("ac_name").ToString
         namee.Text = r("namee").ToString
@@ -183,7 +183,7 @@ Public Class sarf
     Private Sub add_params(ByVal cmd As SqlCommand)
         cmd.Parameters.Add("@s_code", SqlDbType.Int).Value = CInt(Val(s_code.Text))
         cmd.Parameters.Add("@s_date", SqlDbType.DateTime).Value = CDate(s_date.EditValue).Date
-        cmd.Parameters.Add("@s_time", SqlDbType.NVarChar).Value = If(IsDate(s_time.EditValue), Format(CDate(s_time.EditValue), "HH:mm:ss"), "")
+        cmd.Parameters.Add("@s_time", SqlDbType.DateTime).Value = If(IsDate(s_time.EditValue), CObj(CDate(s_time.EditValue)), DBNull.Value)
         cmd.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = ac_code.Text
         cmd.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = ac_name.Text
         cmd.Parameters.Add("@namee", SqlDbType.NVarChar).Value = namee.Text

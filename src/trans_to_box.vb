@@ -65,8 +65,8 @@ Public Class trans_to_box
         Dim r As DataRow = dt.Rows(0)
         oto.Text = r("oto").ToString
         s_code.Text = r("s_code").ToString
-        If IsDate(r("s_date").ToString) Then s_date.EditValue = CDate(r("s_date").ToString)
-        If IsDate(r("s_time").ToString) Then s_time.EditValue = CDate(r("s_time").ToString)
+        If IsDate(r("s_date")) Then s_date.EditValue = CDate(r("s_date"))
+        If IsDate(r("s_time")) Then s_time.EditValue = CDate(r("s_time"))
         from_box.Text = r("from_box").ToString
         to_box.Text = r("to_box").ToString
         amount.Text = r("amount").ToString
@@ -168,7 +168,7 @@ Public Class trans_to_box
     Private Sub add_params(ByVal cmd As SqlCommand)
         cmd.Parameters.Add("@s_code", SqlDbType.Int).Value = CInt(Val(s_code.Text))
         cmd.Parameters.Add("@s_date", SqlDbType.DateTime).Value = CDate(s_date.EditValue).Date
-        cmd.Parameters.Add("@s_time", SqlDbType.NVarChar).Value = If(IsDate(s_time.EditValue), Format(CDate(s_time.EditValue), "HH:mm:ss"), "")
+        cmd.Parameters.Add("@s_time", SqlDbType.DateTime).Value = If(IsDate(s_time.EditValue), CObj(CDate(s_time.EditValue)), DBNull.Value)
         cmd.Parameters.Add("@from_box", SqlDbType.NVarChar).Value = from_box.Text
         cmd.Parameters.Add("@to_box", SqlDbType.NVarChar).Value = to_box.Text
         cmd.Parameters.Add("@amount", SqlDbType.Decimal).Value = CDec(amount.Text)

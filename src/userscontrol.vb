@@ -58,6 +58,7 @@ Public Class userscontrol
 
             Me.a01.DataBindings.Add("Checked", DataSet1, "users." & "a01")
             Me.a03.DataBindings.Add("Checked", DataSet1, "users." & "a03")
+            Me.a04.DataBindings.Add("Checked", DataSet1, "users." & "a04")
             Me.a08.DataBindings.Add("Checked", DataSet1, "users." & "a08")
             Me.a09.DataBindings.Add("Checked", DataSet1, "users." & "a09")
 
@@ -383,6 +384,7 @@ Public Class userscontrol
         Save_Barnches()
         Save_Boxes()
         Save_Years()
+        GeneralProps.users_list_fill()
         Me.Close()
     End Sub
     Sub Fill_ListBranch()

@@ -60,6 +60,8 @@ Namespace DevExpress.XtraReports.UI
         Public Property Func As SummaryFunc = SummaryFunc.Sum
         Public Property Running As SummaryRunning = SummaryRunning.None
         Public Property IgnoreNullValues As Boolean
+        ''' <summary>Format of the summary value, e.g. "{0:n2}" (the label's TextFormatString comes first).</summary>
+        Public Property FormatString As String
     End Class
 
     Public Class GroupField
@@ -132,7 +134,7 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRPageInfo
         Inherits XRLabel
-        Public Property PageInfo As PageInfo
+        Public Property PageInfo As PageInfo = PageInfo.NumberOfTotal
         ''' <summary>The older designers' name for TextFormatString.</summary>
         Public Property Format As String
     End Class
@@ -179,6 +181,10 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class PageFooterBand
+        Inherits Band
+    End Class
+
+    Public Class GroupHeaderBand
         Inherits Band
     End Class
 

@@ -65,6 +65,21 @@ Namespace DevExpress.XtraReports.UI
             RaiseEvent BeforePrint(Me, e)
         End Sub
 
+        ''' <summary>The pages last built (by ShowPreview or CreatePages).</summary>
+        Public ReadOnly Property Pages As New List(Of PreviewPage)
+
+        ''' <summary>Lays the report out from its bands and data as it is now (BeforePrint is not raised) into Pages.</summary>
+        Public Function CreatePages() As List(Of PreviewPage)
+            Pages.Clear()
+            Pages.AddRange(New PageBuilder(Me).Build())
+            Return Pages
+        End Function
+
+        ''' <summary>The texts a control printed on the built pages, in page order (one per band it printed in).</summary>
+        Public Function PrintedTexts(controlName As String) As List(Of String)
+            Return (From p In Pages From it In p.Items Where it.Control.Name = controlName Select it.Text).ToList()
+        End Function
+
         ''' <summary>The band or control of that Name, or Nothing.</summary>
         Public Function FindControl(name As String, ignoreCase As Boolean) As XRControl
             Dim cmp = If(ignoreCase, StringComparison.OrdinalIgnoreCase, StringComparison.Ordinal)

@@ -93,8 +93,9 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         Private Sub DrawImage(g As Graphics, img As Image, rc As RectangleF, sizing As ImageSizeMode)
-            ' The image's natural size in report units, from its own resolution.
-            Dim w = img.Width * UnitsPerInch / img.HorizontalResolution, h = img.Height * UnitsPerInch / img.VerticalResolution
+            ' The image's natural size in report units, from its own resolution (Mono gives 0 for a new Bitmap: 96 then).
+            Dim w = img.Width * UnitsPerInch / If(img.HorizontalResolution > 0, img.HorizontalResolution, 96)
+            Dim h = img.Height * UnitsPerInch / If(img.VerticalResolution > 0, img.VerticalResolution, 96)
             Select Case sizing
                 Case ImageSizeMode.StretchImage
                     g.DrawImage(img, rc)

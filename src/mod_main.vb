@@ -8,7 +8,7 @@ Imports System.Data.OleDb
 Module mod_main
 
     Public Conn As New SqlConnection(conn_string())
-    Public ConnAcc As New OleDbConnection()
+    Public ConnAcc As OleDbConnection
     ' The copy count that the print handlers put into PrinterSettings.Copies.
     Public c_print As Short = 1
 

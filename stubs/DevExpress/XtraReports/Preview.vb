@@ -50,14 +50,16 @@ Namespace DevExpress.XtraReports.UI
             bmp.SetResolution(dpi, dpi)
             Using g = Graphics.FromImage(bmp)
                 g.Clear(Color.White)
-                Draw(g)
+                Draw(g, dpi)
             End Using
             Return bmp
         End Function
 
-        Public Sub Draw(g As Graphics)
-            g.PageUnit = GraphicsUnit.Inch
-            g.PageScale = 1 / UnitsPerInch
+        ''' <summary>Draws the page on g at dpi pixels to the inch (the Graphics' own DpiX when 0).</summary>
+        Public Sub Draw(g As Graphics, Optional dpi As Single = 0)
+            ' Pixel page unit and a scale transform: libgdiplus draws no text under other page units or a PageScale.
+            g.PageUnit = GraphicsUnit.Pixel
+            g.ScaleTransform(If(dpi > 0, dpi, g.DpiX) / UnitsPerInch, If(dpi > 0, dpi, g.DpiY) / UnitsPerInch)
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
             For Each it In Items
                 Dim c = it.Control, rc = it.Bounds
@@ -74,11 +76,17 @@ Namespace DevExpress.XtraReports.UI
                 ElseIf it.Text <> "" Then
                     Dim a = CInt(c.TextAlignment)
                     Dim rtl = If(c.RightToLeft = RightToLeft.Inherit, it.Band.RightToLeft, c.RightToLeft) = RightToLeft.Yes
-                    Using sf As New StringFormat(If(rtl, StringFormatFlags.DirectionRightToLeft, CType(0, StringFormatFlags))),
+                    Using sf As New StringFormat(If(rtl, StringFormatFlags.DirectionRightToLeft, 0) Or StringFormatFlags.LineLimit),
                           fore As New SolidBrush(If(c.ForeColor.IsEmpty, If(it.Band.ForeColor.IsEmpty, Color.Black, it.Band.ForeColor), c.ForeColor))
                         sf.Alignment = If((a And (1 Or 16 Or 256)) <> 0, StringAlignment.Near, If((a And (2 Or 32 Or 512)) <> 0, StringAlignment.Center, StringAlignment.Far))
                         sf.LineAlignment = If(a < 16, StringAlignment.Near, If(a < 256, StringAlignment.Center, StringAlignment.Far))
-                        g.DrawString(it.Text, If(c.Font, If(it.Band.Font, New Font("Times New Roman", 9.75!))), fore, inner, sf)
+                        ' The font in report units (as pixels, so the transform scales it with the page).
+                        Dim f = If(c.Font, If(it.Band.Font, New Font("Times New Roman", 9.75!)))
+                        Using font As New Font(f.FontFamily, f.SizeInPoints * UnitsPerInch / 72, f.Style, GraphicsUnit.Pixel)
+                            g.SetClip(rc)
+                            g.DrawString(it.Text, font, fore, inner, sf)
+                            g.ResetClip()
+                        End Using
                     End Using
                 End If
                 If c.Borders <> BorderSide.None Then
@@ -315,9 +323,13 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>Raises PrintingSystem.StartPrint, then prints the pages to the report's printer; a failure shows in Status.</summary>
         Public Sub PrintReport()
+            Dim doc As New PrintDocument
             Try
-                Dim doc As New PrintDocument
+                ' Mono without a printing system throws here, after it has kept the name.
                 If Report.PrinterName <> "" Then doc.PrinterSettings.PrinterName = Report.PrinterName
+            Catch ex As Exception
+            End Try
+            Try
                 doc.DefaultPageSettings.Landscape = Report.Landscape
                 Report.PrintingSystem.OnStartPrint(New PrintDocumentEventArgs(doc))
                 Dim n = 0

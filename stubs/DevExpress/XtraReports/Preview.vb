@@ -59,6 +59,7 @@ Namespace DevExpress.XtraReports.UI
         Public Sub Draw(g As Graphics, Optional dpi As Single = 0)
             ' Pixel page unit and a scale transform: libgdiplus draws no text under other page units or a PageScale.
             g.PageUnit = GraphicsUnit.Pixel
+            g.ResetTransform()
             g.ScaleTransform(If(dpi > 0, dpi, g.DpiX) / UnitsPerInch, If(dpi > 0, dpi, g.DpiY) / UnitsPerInch)
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
             For Each it In Items
@@ -72,18 +73,25 @@ Namespace DevExpress.XtraReports.UI
                 Dim p = c.Padding, k = UnitsPerInch / If(p.Dpi > 0, p.Dpi, 100)
                 Dim inner As New RectangleF(rc.X + p.Left * k, rc.Y + p.Top * k, rc.Width - (p.Left + p.Right) * k, rc.Height - (p.Top + p.Bottom) * k)
                 If it.Image IsNot Nothing Then
+                    g.SetClip(rc)
                     DrawImage(g, it.Image, inner, CType(c, XRPictureBox).Sizing)
+                    g.ResetClip()
                 ElseIf it.Text <> "" Then
                     Dim a = CInt(c.TextAlignment)
                     Dim rtl = If(c.RightToLeft = RightToLeft.Inherit, it.Band.RightToLeft, c.RightToLeft) = RightToLeft.Yes
-                    Using sf As New StringFormat(If(rtl, StringFormatFlags.DirectionRightToLeft, 0) Or StringFormatFlags.LineLimit),
+                    ' RightToLeft mirrors the alignment; the text's own direction comes from its letters (libgdiplus
+                    ' misplaces text drawn with DirectionRightToLeft).
+                    Using sf As New StringFormat,
                           fore As New SolidBrush(If(c.ForeColor.IsEmpty, If(it.Band.ForeColor.IsEmpty, Color.Black, it.Band.ForeColor), c.ForeColor))
-                        sf.Alignment = If((a And (1 Or 16 Or 256)) <> 0, StringAlignment.Near, If((a And (2 Or 32 Or 512)) <> 0, StringAlignment.Center, StringAlignment.Far))
+                        Dim left = (a And (1 Or 16 Or 256)) <> 0, right = (a And (4 Or 64 Or 1024)) <> 0
+                        sf.Alignment = If(Not (left Or right), StringAlignment.Center, If(left Xor rtl, StringAlignment.Near, StringAlignment.Far))
                         sf.LineAlignment = If(a < 16, StringAlignment.Near, If(a < 256, StringAlignment.Center, StringAlignment.Far))
                         ' The font in report units (as pixels, so the transform scales it with the page).
                         Dim f = If(c.Font, If(it.Band.Font, New Font("Times New Roman", 9.75!)))
                         Using font As New Font(f.FontFamily, f.SizeInPoints * UnitsPerInch / 72, f.Style, GraphicsUnit.Pixel)
-                            g.SetClip(rc)
+                            ' Wrapped lines that would not fit the height (fonts here are wider than Windows' ones): one line.
+                            If g.MeasureString(it.Text, font, CInt(inner.Width), sf).Height > inner.Height + 1 Then sf.FormatFlags = sf.FormatFlags Or StringFormatFlags.NoWrap
+                            g.SetClip(RectangleF.Inflate(rc, UnitsPerInch / 50, 0))  ' libgdiplus sets right-aligned text ~2px past the edge
                             g.DrawString(it.Text, font, fore, inner, sf)
                             g.ResetClip()
                         End Using
@@ -330,8 +338,8 @@ Namespace DevExpress.XtraReports.UI
             Catch ex As Exception
             End Try
             Try
-                doc.DefaultPageSettings.Landscape = Report.Landscape
                 Report.PrintingSystem.OnStartPrint(New PrintDocumentEventArgs(doc))
+                doc.DefaultPageSettings.Landscape = Report.Landscape
                 Dim n = 0
                 AddHandler doc.PrintPage, Sub(s, e)
                                               Report.Pages(n).Draw(e.Graphics)

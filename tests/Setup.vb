@@ -1,0 +1,2 @@
+' The tests share one database and the program's default forms, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>

@@ -33,7 +33,6 @@ Public Class sendsms
                 wc.Encoding = Encoding.UTF8
                 wc.DownloadString(url)
             End Using
-            cls_audit.Insert_audit(Date.Today, Date.Now, My.Settings.user_in, c_Branch_Id, SystemInformation.ComputerName, "نقر", "إرسال رسالة", "إرسال", txtNumbers.Text, "")
             msgbox_save2n("تم إرسال الرسالة بنجاح ")
             Me.Close()
         Catch ex As Exception

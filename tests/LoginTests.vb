@@ -17,7 +17,7 @@ Public Class LoginTests
         p.uname.Text = user
         Ui.Raise(p.uname, "OnLeave")
         If p.Branche_Name.Items.Count > 0 AndAlso p.Branche_Name.Text = "" Then p.Branche_Name.SelectedIndex = 0
-        If yr IsNot Nothing Then p.yr_in.Text = yr
+        p.yr_in.Text = If(yr, CStr(Year(Date.Today)))
         p.inpass.Text = password
         p.Button3.PerformClick()
         Ui.Pump()

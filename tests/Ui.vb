@@ -13,15 +13,18 @@ Public Module Ui
     ''' <summary>Per form type, what to do with the dialog instead of closing it at once.</summary>
     Public Handlers As New Dictionary(Of String, Action(Of Form))
     Private WithEvents T As New Timer With {.Interval = 50, .Enabled = True}
+    Private ReadOnly Answered As New HashSet(Of Form)
 
     Private Sub T_Tick(sender As Object, e As EventArgs) Handles T.Tick
+        Answered.RemoveWhere(Function(x) Not x.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Modal OrElse Not f.Visible OrElse f.Tag Is "answered" Then Continue For
-            f.Tag = "answered"
+            If Not f.Modal OrElse Not f.Visible OrElse Answered.Contains(f) Then Continue For
+            Answered.Add(f)
             Dim name As String = f.GetType().Name
             Said.Add(name & ": " & Message(f))
             If Handlers.ContainsKey(name) Then
-                Handlers(name)(f)
+                Dim h As Action(Of Form) = Handlers(name)
+                f.BeginInvoke(Sub() h(f))
             ElseIf TypeOf f Is welnerex.msgbox_3 Then
                 f.DialogResult = Answer3
             Else

@@ -404,16 +404,18 @@ Public Module Translator
             If depth = 0 AndAlso cur.Count > 0 AndAlso t.Kind = TK.Word AndAlso Not whole Then
                 Dim prev = cur(cur.Count - 1)
                 Dim w = t.Text.ToUpperInvariant()
+                ' ON DELETE / ON UPDATE [SET NULL] of a foreign key in CREATE or ALTER TABLE
+                Dim fkAction = (kind = "CREATE" OrElse kind = "ALTER") AndAlso prev.IsWord("ON", "DELETE", "UPDATE")
                 Dim starts = False
                 Select Case w
                     Case "INSERT", "DELETE", "UPDATE"
-                        starts = Not prev.IsWord("ON") AndAlso Not (w = "UPDATE" AndAlso prev.IsWord("FOR"))
+                        starts = Not fkAction
                     Case "USE", "BACKUP", "RESTORE", "DECLARE", "EXEC", "EXECUTE", "DROP", "ALTER", "CREATE", "PRINT", "IF", "TRUNCATE"
                         starts = True
                     Case "SELECT"
                         starts = Not prev.IsWord("UNION", "ALL", "EXCEPT", "INTERSECT") AndAlso Not (kind = "INSERT" AndAlso Not sawValues)
                     Case "SET"
-                        starts = Not (kind = "UPDATE" AndAlso Not sawSet) AndAlso Not prev.IsWord("DELETE", "UPDATE")
+                        starts = Not (kind = "UPDATE" AndAlso Not sawSet) AndAlso Not fkAction
                 End Select
                 If starts Then
                     res.Add(cur)

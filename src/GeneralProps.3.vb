@@ -610,7 +610,10 @@ Partial Public Class GeneralProps
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         Dim fbd As New FolderBrowserDialog
         fbd.SelectedPath = bak.Text
-        If fbd.ShowDialog() = DialogResult.OK Then bak.Text = fbd.SelectedPath
+        If fbd.ShowDialog() <> DialogResult.OK Then Exit Sub
+        bak.Text = fbd.SelectedPath
+        ' Written to the row now: bak is not focused, so it is not validated before the save.
+        bak.DataBindings("Text").WriteValue()
     End Sub
 
     ' Default-account pickers: frms names the code box; acount_in.in_ac fills it and <box>_t.

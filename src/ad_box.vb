@@ -176,7 +176,7 @@ Public Class ad_box
 				Exy.CommandText = "UPDATE acounts SET ac_maden=@ac_maden, ac_dayen=@ac_dayen, ac_r_date=@ac_r_date WHERE id_nom=@id_nom"
 				Exy.Parameters.Add("@ac_maden", SqlDbType.NVarChar).Value = Me.ac_maden.Text
 				Exy.Parameters.Add("@ac_dayen", SqlDbType.NVarChar).Value = Me.ac_dayen.Text
-				Exy.Parameters.Add("@ac_r_date", SqlDbType.NVarChar).Value = Me.ac_r_date.Text
+				Exy.Parameters.Add("@ac_r_date", SqlDbType.Date).Value = Me.ac_r_date.Text
 				Exy.Parameters.Add("@id_nom", SqlDbType.NVarChar).Value = Me.oto.Text
 
 				Conn.Open()

@@ -12,6 +12,8 @@ Public Class LoginTests
     ''' <summary>Opens the login window, picks the user as a person would (the list, then leaving it) and logs in.</summary>
     Public Shared Function Login(user As String, password As String, Optional yr As String = Nothing) As pass
         Dim p As pass = welnerex.My.MyProject.Forms.pass
+        ' The program's one UI thread keeps the culture that pass_Load sets; a test may run on another thread.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ar-BH")
         If Not p.Visible Then p.Show()
         Ui.Pump()
         p.uname.Text = user

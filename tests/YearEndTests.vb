@@ -80,6 +80,7 @@ Public Class YearEndTests
                 f.Close()
             Next
             db.Exec("UPDATE GeneralProps SET General_bak=@p", "@p", oldBak)
+            Directory.Delete(bak, True)
             welnerex.My.MyProject.Forms.g_mainform.Hide()
         End Try
         Assert.Equal(450D, CDec(db.Scalar("SELECT ac_maden - ac_dayen FROM sub_acounts WHERE ac_code=N'ye01' AND yr=2036 AND branch_id=1")))

@@ -20,7 +20,7 @@ Public Class kashf_h
     ''' </summary>
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
 
-        If String.IsNullOrEmpty(ac_code.Text) Or String.IsNullOrEmpty(from_date.Text) Or String.IsNullOrEmpty(to_date.Text) Then
+        If String.IsNullOrEmpty(ac_code.Text) Or Not IsDate(from_date.Text) Or Not IsDate(to_date.Text) Then
             Mod2.msgbox_f0("يجب كتابة معايير كشف الحساب")
             Exit Sub
         End If
@@ -135,14 +135,15 @@ Public Class kashf_h
 
             ' The period totals use the same inclusive from_d..to_d range as the query's date
             ' filter, so the debit and credit totals cover the dates the detail rows cover.
-            Dim inv1 As Decimal = Dsum("ac_maden", "all_hesabat2", "ac_code= '" & Replace(Me.ac_code.Text, "'", "''") & "' and ac_r_date >='" & CStr(from_d) & "' and  ac_r_date <='" & CStr(to_d) & "' ")
-            Dim in2 As Decimal = Dsum("ac_dayen", "all_hesabat2", "ac_code= '" & Replace(Me.ac_code.Text, "'", "''") & "' and ac_r_date >='" & CStr(from_d) & "' and  ac_r_date <='" & CStr(to_d) & "'")
+            Dim yb As String = If(General_u_fasl = "True", " and yr ='" & curnt_year & "'", "") & " and branch_id ='" & c_Branch_Id & "'"
+            Dim inv1 As Decimal = Dsum("ac_maden", "all_hesabat2", "ac_code= '" & Replace(Me.ac_code.Text, "'", "''") & "' and ac_r_date >='" & CStr(from_d) & "' and  ac_r_date <='" & CStr(to_d) & "' " & yb)
+            Dim in2 As Decimal = Dsum("ac_dayen", "all_hesabat2", "ac_code= '" & Replace(Me.ac_code.Text, "'", "''") & "' and ac_r_date >='" & CStr(from_d) & "' and  ac_r_date <='" & CStr(to_d) & "'" & yb)
 
-            ' The opening balance is every debit and credit in all_hesabat2 for this account dated
+            ' The opening balance is every debit and credit in all_hesabat2 for this account, branch (and year) dated
             ' strictly before from_d. Entries on from_d itself count in the period, not the
             ' opening.
-            Dim in0 As Decimal = Dsum("ac_maden", "all_hesabat2", "ac_code= '" & Replace(Me.ac_code.Text, "'", "''") & "' and ac_r_date <'" & CStr(from_d) & "' ")
-            Dim in00 As Decimal = Dsum("ac_dayen", "all_hesabat2", "ac_code= '" & Replace(Me.ac_code.Text, "'", "''") & "' and ac_r_date <'" & CStr(from_d) & "' ")
+            Dim in0 As Decimal = Dsum("ac_maden", "all_hesabat2", "ac_code= '" & Replace(Me.ac_code.Text, "'", "''") & "' and ac_r_date <'" & CStr(from_d) & "' " & yb)
+            Dim in00 As Decimal = Dsum("ac_dayen", "all_hesabat2", "ac_code= '" & Replace(Me.ac_code.Text, "'", "''") & "' and ac_r_date <'" & CStr(from_d) & "' " & yb)
 
 
             ' Decimals are turned into text through implicit conversion, which formats them with

@@ -39,7 +39,8 @@ Public Class AccountsTests
                                  End Sub
     End Sub
 
-    ''' <summary>Answers the picker: searches the name and double-clicks the row of that code.</summary>
+    ''' <summary>Answers the picker: searches the name, selects the row of that code, types a letter in the list (the
+    ''' picker stays open) and presses Enter.</summary>
     Private Shared Sub PickAccount(code As String, name As String)
         Ui.Handlers("acount_in") = Sub(f)
                                        Dim p = CType(f, acount_in)
@@ -49,7 +50,10 @@ Public Class AccountsTests
                                            p.Close()
                                        Else
                                            it.Selected = True
-                                           Ui.Raise(p.ListView1, "OnDoubleClick")
+                                           Dim closing As Boolean = False
+                                           AddHandler p.FormClosing, Sub() closing = True
+                                           Ui.Raise(p.ListView1, "OnKeyPress", New KeyPressEventArgs("a"c))
+                                           If Not closing Then Ui.Raise(p.ListView1, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
                                        End If
                                    End Sub
     End Sub
@@ -186,7 +190,10 @@ Public Class AccountsTests
         Dim code As String = "10T1", name As String = "عميل كشف الحساب"
         Try
             AddAccount("عميل", code, name)
-            db.Exec("INSERT INTO sub_acounts (ac_code,ac_maden,ac_dayen,ac_r_date,yr,branch_id) VALUES (@c,1000,0,@d,@y,1)", "@c", code, "@d", New Date(yr, 1, 1), "@y", yr)
+            ' Last year: opening 600 and a sale of 400, carried into this year as an opening of 1000 (as the year-end wizard does).
+            db.Exec("INSERT INTO sub_acounts (ac_code,ac_maden,ac_dayen,ac_r_date,yr,branch_id) VALUES (@c,600,0,@d,@y,1)", "@c", code, "@d", New Date(yr - 1, 1, 1), "@y", yr - 1)
+            AddInvoice("f_sale", code, 9100, New Date(yr - 1, 6, 1), 1, yr - 1, 400, 0)
+            db.Exec("INSERT INTO sub_acounts (ac_code,ac_maden,ac_dayen,ac_r_date,yr,branch_id,lok) VALUES (@c,1000,0,@d,@y,1,1)", "@c", code, "@d", New Date(yr, 1, 1), "@y", yr)
             AddInvoice("f_sale", code, 9101, New Date(yr, 1, 15), 1, yr, 200, 0)      ' before the range: in the opening
             AddInvoice("f_sale", code, 9102, New Date(yr, 2, 10), 1, yr, 300, 0)      ' a credit sale in the range
             db.Exec("INSERT INTO kabd (id_ky,s_code,s_date,ac_code,ac_name,box_name,amount0,memo,branch_id,yr) VALUES (@ky,9103,@d,@c,@n,N'الصندوق الرئيسي',250,N'دفعة',1,@y)",
@@ -204,6 +211,7 @@ Public Class AccountsTests
             Assert.Equal(1250D, Num(r.PrintedTexts("safi")(0)))
         Finally
             Ui.Handlers.Remove("acount_in")
+            welnerex.My.MyProject.Forms.kashf_h.Button10.PerformClick()   ' إغلاق: the next menu click opens a new one
             Cleanup(code)
             Ui.CloseAll()
             Main.Hide()
@@ -237,6 +245,7 @@ Public Class AccountsTests
             Assert.Equal(70D, Num(r.PrintedTexts("s1").Last()))
         Finally
             Ui.Handlers.Remove("acount_in")
+            welnerex.My.MyProject.Forms.kashf_h.Button10.PerformClick()   ' إغلاق: the next menu click opens a new one
             Cleanup(cust, supp)
             Ui.CloseAll()
             Main.Hide()
@@ -252,19 +261,22 @@ Public Class AccountsTests
             db.Exec("INSERT INTO kabd (id_ky,s_code,s_date,ac_code,ac_name,box_name,amount0,branch_id,yr) VALUES (@ky,9401,@d,@c,@n,N'الصندوق الرئيسي',10,1,@y)",
                     "@ky", code & "-9401", "@d", Date.Today, "@c", code, "@n", name, "@y", yr)
             Dim f = OpenAccounts()
-            Dim before As Integer = db.Scalar("SELECT count(*) FROM acounts")
             OnCard(Sub(c) c.ac_name.Text = "  ")
             f.Button1.PerformClick()
-            Assert.Contains("msgbox_f: لا يمكن ترك اسم الحساب فارغا", Ui.Said)
+            Ui.Pump()
+            Assert.Contains("msgbox_f: لا يمكن ترك اسم الحساب فارغا ", Ui.Said)
             OnCard(Sub(c) c.ac_name.Text = name)
             f.Button1.PerformClick()
+            Ui.Pump()
             Assert.Contains("msgbox_f: هذا الحساب مسجل من قبل", Ui.Said)
-            Assert.Equal(before, db.Scalar("SELECT count(*) FROM acounts"))
+            Assert.Equal(1, db.Scalar("SELECT count(*) FROM acounts WHERE ac_name=@n OR ac_name=N'  '", "@n", name))
 
             f.s1.Text = name
             f.Button2.PerformClick()
+            Ui.Pump()   ' msgbox_f is one instance: let Ui see it hidden before it shows again
             Assert.Contains("يرجى اختيار حساب للتعديل عليه", Ui.Last())
             f.Button3.PerformClick()
+            Ui.Pump()
             Assert.Contains("يرجى اختيار حساب للحذف", Ui.Last())
             f.ListView1.Items(0).Selected = True
             Ui.Answer3 = DialogResult.Yes
@@ -288,6 +300,7 @@ Public Class AccountsTests
         Try
             AddAccount("عميل", code, name)
             ShowStatement(Main.كشفحسابToolStripMenuItem, "", "", "01/02/" & yr, "28/02/" & yr)
+            Ui.Pump()
             Assert.Contains("يجب كتابة معايير كشف الحساب", Ui.Last())
             ShowStatement(Main.كشفحسابToolStripMenuItem, code, name, "", "28/02/" & yr)
             Assert.Equal(code, welnerex.My.MyProject.Forms.kashf_h.ac_code.Text)
@@ -295,6 +308,7 @@ Public Class AccountsTests
             Assert.Empty(Application.OpenForms.OfType(Of ReportPreviewForm)())
         Finally
             Ui.Handlers.Remove("acount_in")
+            welnerex.My.MyProject.Forms.kashf_h.Button10.PerformClick()   ' إغلاق: the next menu click opens a new one
             Cleanup(code)
             Ui.CloseAll()
             Main.Hide()
@@ -315,17 +329,21 @@ Public Class AccountsTests
             For Each b In {f.Button1, f.Button2, f.Button3}
                 Ui.Said.Clear()
                 b.PerformClick()
+                Ui.Pump()   ' msgbox_f is one instance: let Ui see it hidden before it shows again
                 Assert.Equal("msgbox_f: عفوا يا سيد : acc_plain  ليس لديك صلاحية", Ui.Last())
             Next
             f.Close()
             For Each item In {Main.كشفحسابToolStripMenuItem, Main.كشفحساببالأصنافToolStripMenuItem, Main.كشفحسابموردبالأصنافToolStripMenuItem}
                 Ui.Said.Clear()
                 item.PerformClick()
+                Ui.Pump()
                 Assert.Contains("ليس لديك صلاحية", Ui.Last())
             Next
             Assert.Empty(Application.OpenForms.OfType(Of kashf_h)())
         Finally
             Ui.CloseAll()
+            Main.Hide()
+            LoginTests.Login("admin", "123")   ' leave the admin's rights in the globals
             Main.Hide()
         End Try
     End Sub

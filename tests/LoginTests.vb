@@ -35,6 +35,7 @@ Public Class LoginTests
 
     <Fact>
     Public Sub Good_login_fills_the_globals_and_opens_the_main_window()
+        Dim logs As Integer = db.Scalar("SELECT COUNT(*) FROM logs")
         Dim p As pass = Login("admin", "123")
         Assert.Contains(Ui.Said, Function(s) s.StartsWith("regest"))
         Assert.True(welnerex.My.MyProject.Forms.g_mainform.Visible)
@@ -43,7 +44,7 @@ Public Class LoginTests
         Assert.Equal(Year(Date.Today), GlobalVariables.curnt_year)
         Assert.Equal(1, GlobalVariables.c_Branch_Id)
         Assert.Contains("الفرع الحالي", welnerex.My.MyProject.Forms.g_mainform.Text)
-        Assert.Equal(1, db.Scalar("SELECT COUNT(*) FROM logs"))
+        Assert.Equal(logs + 1, db.Scalar("SELECT COUNT(*) FROM logs"))
         ' Logging out and in again keeps one branch text in the title.
         welnerex.My.MyProject.Forms.g_mainform.Hide()
         Login("admin", "123")
@@ -54,6 +55,8 @@ Public Class LoginTests
 
     <Fact>
     Public Sub Each_wrong_field_is_refused_with_its_message()
+        Dim main As g_mainform = welnerex.My.MyProject.Forms.g_mainform
+        If main.Visible Then main.تسجيلخروجToolStripMenuItem.PerformClick()
         Dim p As pass = Login("", "123")
         Assert.Equal("اسم المستخدم غير صحيح", p.IncCrect.Text)
         p = Login("admin", "")

@@ -20,6 +20,7 @@ Public Module Ui
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse Answered.Contains(f) Then Continue For
             Answered.Add(f)
+            AddHandler f.VisibleChanged, Sub() If Not f.Visible Then Answered.Remove(f)
             Dim name As String = f.GetType().Name
             Said.Add(name & ": " & Message(f))
             If Handlers.ContainsKey(name) Then

@@ -288,7 +288,7 @@ Namespace DevExpress.XtraReports.UI
         Private Function Value(b As XRBinding, row As DataRow) As Object
             Dim m = If(b.DataMember, ""), dot = m.LastIndexOf("."c)
             Dim table = If(dot < 0, "", m.Substring(0, dot)), col = m.Substring(dot + 1)
-            If row IsNot Nothing AndAlso row.Table.Columns.Contains(col) AndAlso (b.DataSource Is Nothing OrElse b.DataSource Is r.DataSource OrElse table = "" OrElse String.Equals(table, row.Table.TableName, StringComparison.OrdinalIgnoreCase)) Then Return row(col)
+            If row IsNot Nothing AndAlso row.Table.Columns.Contains(col) AndAlso (table = "" OrElse String.Equals(table, row.Table.TableName, StringComparison.OrdinalIgnoreCase)) Then Return row(col)
             Dim t As DataTable = Nothing
             If TypeOf b.DataSource Is DataSet AndAlso CType(b.DataSource, DataSet).Tables.Contains(table) Then t = CType(b.DataSource, DataSet).Tables(table)
             If TypeOf b.DataSource Is DataTable Then t = CType(b.DataSource, DataTable)

@@ -59,7 +59,7 @@ Public Class doff
         kabd.fs_code_0.Enabled = False
         kabd.Button3.Enabled = False
         kabd.dg.Enabled = False
-        kabd.ShowDialog()
+        If kabd.Visible Then kabd.BringToFront() Else kabd.ShowDialog()
     End Sub
     Private Sub ListView1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView1.SelectedIndexChanged
         If ListView1.SelectedItems.Count > 0 Then

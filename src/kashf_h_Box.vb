@@ -99,8 +99,8 @@ Public Class kashf_h_Box
             n2 = Dsum("amount", "harakat2", "box_name= '" & box_name & "' and s_date >='" & from_ddate & "' and  s_date <='" & to_ddate & "'and branch_id ='" & GlobalVariables.c_Branch_Id & "'")
             ' Opening totals cover every movement of this box and branch dated before the start
             ' date.
-            t1 = Dsum("amount0", "harakat2", "box_name= '" & box_name & "' and s_date <'" & from_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'")
-            t2 = Dsum("amount", "harakat2", "box_name= '" & box_name & "' and s_date <'" & from_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'")
+            t1 = Dsum("amount0", "harakat2", "box_name= '" & box_name & "' and s_date <'" & from_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & If(GlobalVariables.General_u_fasl, " and yr ='" & GlobalVariables.curnt_year & "'", ""))
+            t2 = Dsum("amount", "harakat2", "box_name= '" & box_name & "' and s_date <'" & from_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & If(GlobalVariables.General_u_fasl, " and yr ='" & GlobalVariables.curnt_year & "'", ""))
             CType(rpt1.a1, XRFieldEmbeddableControl).Text = CStr(t1)
             CType(rpt1.a2, XRFieldEmbeddableControl).Text = CStr(t2)
             CType(rpt1.m1, XRFieldEmbeddableControl).Text = CStr(n1 + t1)

@@ -8,6 +8,8 @@ Public Class MainWindowTests
 
     Public Sub New(db As Db)
         Me.db = db
+        ' pass_Load sets this culture on the program's one thread; xunit starts each test on the invariant one.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ar-BH")
     End Sub
 
     Private Shared ReadOnly Property Main As g_mainform
@@ -41,6 +43,10 @@ Public Class MainWindowTests
         Assert.True(cf.Visible)
         Assert.Same(Main, cf.MdiParent)
         Assert.Equal(Format(Date.Today, "dd/MM/yyyy"), cf.date_def.Text)
+        ' Picking a working date changes c_def_date.
+        cf.DTP1.Value = Date.Today.AddDays(-1)
+        Assert.Equal(Date.Today.AddDays(-1), GlobalVariables.c_def_date)
+        cf.DTP1.Value = Date.Today
 
         ' The tools entry asks for a code in Mono's InputBox, a plain Form with one TextBox.
         Ui.Handlers("Form") = Sub(f)
@@ -182,7 +188,7 @@ Public Class MainWindowTests
         l.Start()
         Dim closed As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
         l.Stop()
-        IO.File.WriteAllText(file, Mod2.EncryptConnection("Data Source=127.0.0.1," & closed & ";Initial Catalog=welnerex;User ID=sa;Password=welnerex"), Text.Encoding.GetEncoding("windows-1256"))
+        IO.File.WriteAllText(file, Mod2.EncryptConnection("Data Source=127.0.0.1," & closed & ";Initial Catalog=welnerex;User ID=sa;Password=welnerex;Connect Timeout=1"), Text.Encoding.GetEncoding("windows-1256"))
         Dim port As String = New SqlClient.SqlConnectionStringBuilder(db.ConnectionString).DataSource.Split(","c)(1)
         Dim refused As String = Nothing
         Ui.Handlers("intro") = Sub(f)

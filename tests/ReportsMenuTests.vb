@@ -23,12 +23,8 @@ Public Class ReportsMenuTests
         End Get
     End Property
 
-    Private Shared Function Num(s As String) As Decimal
-        Return CDec(s)
-    End Function
-
     Private Shared Function One(r As XtraReport, name As String) As Decimal
-        Return Num(ReportsTests.Printed(r, name).Single())
+        Return CDec(ReportsTests.Printed(r, name).Single())
     End Function
 
     ''' <summary>An invoice header in f_sale, re_sale, f_purch or f_re_purch.</summary>
@@ -40,12 +36,15 @@ Public Class ReportsMenuTests
 
     Private Sub CleanUp()
         For Each t In {"acounts", "sub_acounts", "f_sale", "re_sale", "f_purch", "f_re_purch", "kabd", "sarf"}
-            db.Exec("DELETE FROM " & t & " WHERE ac_code LIKE '096%' OR id_ky LIKE 'R9-%'")
+            db.Exec("DELETE FROM " & t & " WHERE ac_code LIKE '096%'")
         Next
         db.Exec("DELETE FROM sf_sale WHERE id_ky LIKE 'R9-%'")
         db.Exec("DELETE FROM sub_re_sale WHERE id_ky LIKE 'R9-%'")
         db.Exec("DELETE FROM notes WHERE id_ky LIKE 'R9-%'")
         db.Exec("DELETE FROM Branche_props WHERE branch_id IN (10, 11)")
+        For Each x In Application.OpenForms.Cast(Of Form)().Where(Function(o) TypeOf o Is day_movment OrElse TypeOf o Is all_tax OrElse TypeOf o Is All_Attention OrElse TypeOf o Is Eshtrak OrElse TypeOf o Is wared OrElse TypeOf o Is sendsms).ToList()
+            x.Close()
+        Next
         db.Exec("UPDATE Branche_props SET SMS_Geat = NULL, SMS_UName = NULL, SMS_Password = NULL, SMS_Sender = NULL WHERE branch_id = 1")
     End Sub
 
@@ -74,22 +73,21 @@ Public Class ReportsMenuTests
             f.date_to.Text = day
             f.Button9.PerformClick()
 
-            Assert.Equal({1D, 200D, 230D, 0D}, {Num(f.a1.Text), Num(f.a2.Text), Num(f.a3.Text), Num(f.a4.Text)})
-            Assert.Equal({1D, 40D, 46D}, {Num(f.b1.Text), Num(f.b2.Text), Num(f.b3.Text)})
-            Assert.Equal({1D, 100D, 115D}, {Num(f.c1.Text), Num(f.c2.Text), Num(f.c3.Text)})
-            Assert.Equal({1D, 70D, 1D, 25D}, {Num(f.g1.Text), Num(f.g2.Text), Num(f.f1.Text), Num(f.f2.Text)})
-            Assert.Equal({30D, 6D, 15D, 9D}, {Num(f.tax1.Text), Num(f.tax2.Text), Num(f.tax3.Text), Num(f.tax_safi.Text)})
+            Assert.Equal({1D, 200D, 230D, 0D}, {CDec(f.a1.Text), CDec(f.a2.Text), CDec(f.a3.Text), CDec(f.a4.Text)})
+            Assert.Equal({1D, 40D, 46D}, {CDec(f.b1.Text), CDec(f.b2.Text), CDec(f.b3.Text)})
+            Assert.Equal({1D, 100D, 115D}, {CDec(f.c1.Text), CDec(f.c2.Text), CDec(f.c3.Text)})
+            Assert.Equal({1D, 70D, 1D, 25D}, {CDec(f.g1.Text), CDec(f.g2.Text), CDec(f.f1.Text), CDec(f.f2.Text)})
+            Assert.Equal({30D, 6D, 15D, 9D}, {CDec(f.tax1.Text), CDec(f.tax2.Text), CDec(f.tax3.Text), CDec(f.tax_safi.Text)})
             ' Box: opening 1000, sale +230, return -46, purchase -115, receipt +70, payment -25.
-            Assert.Equal({1000D, 230D, -46D, -115D, 70D, -25D}, {Num(f.box1.Text), Num(f.box2.Text), Num(f.box3.Text), Num(f.box4.Text), Num(f.box6.Text), Num(f.box7.Text)})
+            Assert.Equal({1000D, 230D, -46D, -115D, 70D, -25D}, {CDec(f.box1.Text), CDec(f.box2.Text), CDec(f.box3.Text), CDec(f.box4.Text), CDec(f.box6.Text), CDec(f.box7.Text)})
             Assert.Equal("1114.00", f.box8.Text)
-            Assert.Equal({50D, 10D, 25D, 15D}, {Num(f.rep_sale.Text), Num(f.rep_re_sale.Text), Num(f.mas.Text), Num(f.rep_safi.Text)})
+            Assert.Equal({50D, 10D, 25D, 15D}, {CDec(f.rep_sale.Text), CDec(f.rep_re_sale.Text), CDec(f.mas.Text), CDec(f.rep_safi.Text)})
 
             Dim r = ReportsTests.OpenPreview(Sub() f.Button6.PerformClick())
             Assert.Equal(200D, One(r, "a2"))
             Assert.Equal(9D, One(r, "tax_safi"))
             Assert.Equal("1114.00", ReportsTests.Printed(r, "box8").Single())
             Assert.Equal(Box, ReportsTests.Printed(r, "box_name").Single())
-            f.Close()
         Finally
             CleanUp()
             Ui.CloseAll()
@@ -123,9 +121,9 @@ Public Class ReportsMenuTests
             f.Button9.PerformClick()
 
             Assert.Equal(6, f.ListView1.Items.Count)
-            Assert.Equal({165D, 135D, 30D}, {Num(f.total_dayen.Text), Num(f.total_maden.Text), Num(f.total_safi.Text)})
+            Assert.Equal({165D, 135D, 30D}, {CDec(f.total_dayen.Text), CDec(f.total_maden.Text), CDec(f.total_safi.Text)})
             Dim ret = f.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text.Trim() = "مرتجع البيع")
-            Assert.Equal(30D, Num(ret.SubItems(11).Text))
+            Assert.Equal(30D, CDec(ret.SubItems(11).Text))
 
             Dim r = ReportsTests.OpenPreview(Sub() f.Button6.PerformClick())
             Assert.Equal(6, ReportsTests.Printed(r, "f_kind").Count)
@@ -136,6 +134,11 @@ Public Class ReportsMenuTests
             Assert.Equal({1000D, 300D, 1300D, 200D, 120D}, {One(r, "a01"), One(r, "a03"), One(r, "a06"), One(r, "a07"), One(r, "t01")})
             Assert.Equal({600D, 100D, 75D, 100D, 15D, 90D}, {One(r, "b01"), One(r, "b07"), One(r, "t03"), One(r, "mr1_1"), One(r, "mr1_3"), One(r, "t06")})
             Assert.Equal(30D, One(r, "t07"))
+
+            ' Only what was not collected: the zero-rated sale paid nothing.
+            f.tah.Text = "غير محصلة"
+            f.Button9.PerformClick()
+            Assert.Equal({"المبيعات الخاضعة للنسبة صفر"}, f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text))
 
             ' No document kind chosen: refused with the code's message.
             For i = 0 To f.List1.Items.Count - 1
@@ -148,7 +151,6 @@ Public Class ReportsMenuTests
             Ui.Raise(f.date_to, "OnLeave")
             Ui.Pump()
             Assert.EndsWith("تاريخ غير صالح", Ui.Last())
-            f.Close()
         Finally
             CleanUp()
             Ui.CloseAll()
@@ -165,6 +167,15 @@ Public Class ReportsMenuTests
         Dim log As String = Path.Combine(db.Data, "sms.log")
         Dim dll As String = Directory.GetFiles(Path.Combine(Db.Repo, "stubs", "smsgateway", "bin"), "smsgateway.dll", SearchOption.AllDirectories)(0)
         Dim gateway = Process.Start(New ProcessStartInfo("dotnet", """" & dll & """ " & port & " """ & log & """") With {.UseShellExecute = False})
+        For i = 1 To 100
+            Try
+                Using c As New TcpClient("127.0.0.1", port)
+                End Using
+                Exit For
+            Catch ex As SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
         Dim t = Date.Today
         Try
             db.Exec("UPDATE Branche_props SET SMS_Geat = @g, SMS_UName = 'u1', SMS_Password = 'p1', SMS_Sender = 'SHOP' WHERE branch_id = 1", "@g", "http://127.0.0.1:" & port & "/send")
@@ -192,6 +203,7 @@ Public Class ReportsMenuTests
             ' No subscription chosen.
             f.Button2.PerformClick()
             Assert.Equal("msgbox_f: يرجى اختيار ملف اشتراك لعرض معلوماته ", Ui.Last())
+            Ui.Pump()
             f.Button3.PerformClick()
             Assert.Equal("msgbox_f: يرجى اختيار ملف اشتراك لعرض معلوماته ", Ui.Last())
 
@@ -227,7 +239,6 @@ Public Class ReportsMenuTests
             Ui.Answer3 = DialogResult.No
             Assert.Contains("تم إيقاف التنبيه", Ui.Last())
             Assert.Equal(False, db.Scalar("SELECT SubscriptionAttention FROM sf_sale WHERE id_ky = 'R9-S1' AND sf_k_name = N'اشتراك شهري'"))
-            es.Close()
             f.Button9.PerformClick()
             Assert.Equal({"اشتراك سنوي"}, f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(6).Text))
 
@@ -249,20 +260,22 @@ Public Class ReportsMenuTests
             n.id_ky.Text = "R9-S1"
             n.n_oto = wr.ListView2.Items(0).SubItems(0).Text
             n.n_datetime.Text = Date.Now
-            n.nots.Text = "سيجدد الأسبوع القادم"
-            n.Button1.PerformClick()
+            Ui.Handlers("w_note") = Sub(w)
+                                        CType(w, w_note).nots.Text = "سيجدد الأسبوع القادم"
+                                        CType(w, w_note).Button1.PerformClick()
+                                    End Sub
+            n.ShowDialog()
+            Ui.Handlers.Remove("w_note")
             Assert.Contains("تم التعديل على الملاحظة بنجاح", Ui.Last())
             wr.SimpleButton4.PerformClick()
             Assert.Equal({"سيجدد الأسبوع القادم"}, wr.ListView2.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text))
             Assert.Equal(1, db.Scalar("SELECT COUNT(*) FROM notes WHERE id_ky = 'R9-S1' AND tbl_kind = 'wared'"))
-            wr.Close()
 
             ' An invalid range: the list stays empty and the code's error shows.
             f.DateFrom.Text = "45/13/2026"
             f.Button9.PerformClick()
             Assert.Empty(f.ListView1.Items)
             Assert.StartsWith("msgbox_f: حدث خطأ غير معروف", Ui.Last())
-            f.Close()
         Finally
             Try
                 gateway.Kill()
@@ -287,11 +300,15 @@ Public Class ReportsMenuTests
             Dim refused = "msgbox_f: عفوا يا سيد : r9user  ليس لديك صلاحية"
             Main.تقريرالحركةاليوميةToolStripMenuItem.PerformClick()
             Assert.Equal(refused, Ui.Last())
+            Ui.Pump()
             Main.تحليلالضريبةوالإقرارالضريبيToolStripMenuItem.PerformClick()
             Assert.Equal(refused, Ui.Last())
+            Ui.Pump()
+            Dim alerts = Application.OpenForms.OfType(Of All_Attention)().Count()
             Main.تنبيهاتالاشتراكاتToolStripMenuItem.PerformClick()
             Assert.Equal(refused, Ui.Last())
-            Assert.Empty(Application.OpenForms.OfType(Of All_Attention)().Where(Function(x) x.Visible))
+            Ui.Pump()
+            Assert.Equal(alerts, Application.OpenForms.OfType(Of All_Attention)().Count())
 
             ' With the daily report allowed but not the profit figures, those stay hidden.
             db.Exec("UPDATE users SET f01 = 1 WHERE U_username = 'r9user'")

@@ -12,4 +12,5 @@ trap 'kill $srv 2>/dev/null' EXIT
 sleep 2
 cd src/bin/Debug
 export MONO_IOMAP=all
-if [ -n "$DISPLAY" ]; then mono welnerex.exe; else xvfb-run -a -s "-screen 0 1280x900x24" mono welnerex.exe; fi
+# Its own display holds the widest form (users_move), with openbox so that the main window opens maximized.
+if [ -n "$DISPLAY" ]; then mono welnerex.exe; else xvfb-run -a -s "-screen 0 1920x1080x24" sh -c 'openbox & mono welnerex.exe'; fi

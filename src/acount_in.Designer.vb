@@ -357,7 +357,7 @@ Partial Class acount_in
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoSize = True
-        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowOnly
         Me.BackColor = System.Drawing.Color.White
         Me.CancelButton = Me.Button5
         Me.ClientSize = New System.Drawing.Size(709, 387)

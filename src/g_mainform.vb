@@ -168,12 +168,12 @@ Public Class g_mainform
             Exit Sub
 
         End If
-        ' Show runs first, then the range is set to today at both ends.
+        ' The range is set to today at both ends before Show, so that the dates' Leave checks find them filled.
         day_movment.MdiParent = Me
-        day_movment.Show()
         day_movment.reng.Text = "اليوم"
         day_movment.date_from.Text = Date.Today
         day_movment.date_to.Text = Date.Today
+        day_movment.Show()
 
     End Sub
 
@@ -400,7 +400,6 @@ Public Class g_mainform
 
         End If
         all_tax.MdiParent = Me
-        all_tax.Show()
         all_tax.reng.Text = "الشهر الحالي"
         ' This covers the first to the last day of the current month and relies on the same
         ' day-first parsing as the statements.
@@ -408,6 +407,7 @@ Public Class g_mainform
         ' DaysInMonth gives the last day. For example, month 2 gives 29 in a leap year and 28
         ' otherwise.
         all_tax.date_to.Text = CDate(Date.DaysInMonth(Date.Now.Year, Date.Now.Month) & "/" & DateAndTime.Month(Date.Today).ToString.PadLeft(2, "0") & "/" & DateAndTime.Year(Date.Today))
+        all_tax.Show()
     End Sub
 
     Private Sub معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles معالجإغلاقالسنةالماليةوترحيلالأرصدةToolStripMenuItem.Click

@@ -95,6 +95,22 @@ Public Class ReportsMenuTests
     End Sub
 
     <Fact>
+    Public Sub Daily_movement_opens_from_the_menu_on_today_without_a_message()
+        LoginTests.Login("admin", "123")
+        Try
+            Ui.Said.Clear()
+            Main.تقريرالحركةاليوميةToolStripMenuItem.PerformClick()
+            Ui.Pump(500)
+            Dim f = welnerex.My.MyProject.Forms.day_movment
+            Assert.Empty(Ui.Said)
+            Assert.Equal({Date.Today, Date.Today}, {CDate(f.date_from.Text), CDate(f.date_to.Text)})
+        Finally
+            CleanUp()
+            Ui.CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Tax_list_and_both_prints_take_the_chosen_branch_only()
         Try
             db.Exec("INSERT INTO Branche_props (branch_id, Branche_copmpany_a) VALUES (10, N'فرع الضريبة 10')")

@@ -208,6 +208,35 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub The_pickers_open_at_their_designed_width_and_take_the_pick()
+        LoginTests.Login("admin", "123")
+        Dim width As Integer
+        Try
+            Dim g = OpenSettings(6)
+            Ui.Handlers("acount_in") = Sub(fm)
+                                           width = fm.ClientSize.Width
+                                           SelectRow(CType(fm, acount_in).ListView1, 2, "1201")
+                                           Ui.Raise(CType(fm, acount_in).ListView1, "OnDoubleClick")
+                                       End Sub
+            g.Button26.PerformClick()
+            Ui.Pump()
+            Assert.True(width >= 709)
+            Assert.Equal("الصندوق الرئيسي", g.nakd01_t.Text)
+            g.Close()
+            g = OpenSettings(8)
+            g.Button11.PerformClick()
+            Ui.Pump()
+            Click(F.userscontrol.Button3)
+            Assert.True(F.Defults_in.ClientSize.Width >= 580)
+            PickDefault("الفرع الرئيسي")
+            Assert.Contains(F.userscontrol.ListBranch.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(1).Text = "الفرع الرئيسي")
+        Finally
+            Ui.Handlers.Remove("acount_in")
+            Ui.CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub User_is_added_with_a_branch_box_and_year_logs_in_is_edited_and_deleted_with_its_rows()
         Dim yr As String = CStr(Year(Date.Today))
         LoginTests.Login("admin", "123")

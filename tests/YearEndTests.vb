@@ -34,6 +34,19 @@ Public Class YearEndTests
     End Sub
 
     <Fact>
+    Public Sub The_wizard_opens_on_its_welcome_text_with_the_database_named()
+        LoginTests.Login("admin", "123")
+        Dim w As wizard01 = OpenWizard()
+        Try
+            Assert.Same(w.WelcomeWizardPage1, w.WizardControl1.SelectedPage)
+            Assert.Contains("معالج إغلاق السنة المالية", w.Label3.Text)
+            Assert.Equal("welnerex", w.ComboBox1.Text)
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Closing_a_year_backs_up_and_carries_balances_stock_and_user_years()
         db.Exec("INSERT INTO acounts (ac_kind, ac_code, ac_name, Branch_Id) VALUES (N'عميل', N'ye01', N'عميل الإقفال', 1), (N'مورد', N'ye02', N'مورد الإقفال', 1), (N'صندوق', N'ye03', N'صندوق الإقفال', 1)")
         db.Exec("INSERT INTO user_year (User_ID, U_username, yr) VALUES (1, N'admin', 2035)")
@@ -57,7 +70,6 @@ Public Class YearEndTests
             Assert.NotNull(w)
             NextPage(w)
             Assert.Same(w.WizardPage1, w.WizardControl1.SelectedPage)
-            w.ComboBox1.SelectedItem = "welnerex"
             w.Button1.PerformClick()
             Assert.Single(Directory.GetFiles(bak, "welnerex_*.bak"))
             NextPage(w)

@@ -103,15 +103,12 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("welnerex")>
-        Public Property db() As String
+        Public ReadOnly Property db() As String
             Get
                 Return CType(Me("db"), String)
             End Get
-            Set(value As String)
-                Me("db") = value
-            End Set
         End Property
     End Class
 

@@ -232,6 +232,7 @@ Public Class SettingsTests
             Assert.Contains(F.userscontrol.ListBranch.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(1).Text = "الفرع الرئيسي")
         Finally
             Ui.Handlers.Remove("acount_in")
+            F.userscontrol.Close()
             Ui.CloseAll()
         End Try
     End Sub

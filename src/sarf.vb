@@ -27,7 +27,7 @@ Public Class sarf
     ''' </summary>
     Public Sub maxid_sarf()
         fill_boxes()
-        s_code.Text = next_code()
+        s_code.Text = next_code("sarf")
         id_ky.Text = System.Guid.NewGuid.ToString
         oto.Text = ""
         ac_code.Text = ""
@@ -40,18 +40,6 @@ Public Class sarf
         box_name.Text = Branch_Branche_CashBoxName
         set_edit(True)
     End Sub
-
-    Private Function next_code() As Integer
-        Dim sql As String = "SELECT max(s_code) as id FROM sarf WHERE branch_id=@branch_id"
-        If General_u_fasl Then sql &= " and yr=@yr"
-        Dim cmd As New SqlCommand(sql, Conn)
-        cmd.Parameters.Add("@branch_id", SqlDbType.Int).Value = c_Branch_Id
-        cmd.Parameters.Add("@yr", SqlDbType.Int).Value = curnt_year
-        Conn.Open()
-        Dim v As Object = cmd.ExecuteScalar()
-        Conn.Close()
-        Return CInt(NZ(v)) + 1
-    End Function
 
     ''' <summary>
     ''' Shows the voucher that SQLstr_sarf selects, in view mode.
@@ -127,25 +115,16 @@ Public Class sarf
             Exit Sub
         End If
         Try
+            Dim cmd As SqlCommand
             If hala.Text = "new" Then
-                If CInt(Val(s_code.Text)) < 1 Or code_taken() Then s_code.Text = next_code()
-                Dim cmd As New SqlCommand("INSERT INTO sarf (s_code,s_date,s_time,ac_code,ac_name,namee,box_name,amount,s_kind,mostalem,memo,id_ky,yr,branch_id,user_add,date_add,lok,gor_id,gor_id_ky) values (@s_code,@s_date,@s_time,@ac_code,@ac_name,@namee,@box_name,@amount,@s_kind,@mostalem,@memo,@id_ky,@yr,@branch_id,@user_add,@date_add,@lok,@gor_id,@gor_id_ky)", Conn)
+                If CInt(Val(s_code.Text)) < 1 Or code_taken("sarf", CInt(Val(s_code.Text))) Then s_code.Text = next_code("sarf")
+                cmd = New SqlCommand("INSERT INTO sarf (s_code,s_date,s_time,ac_code,ac_name,namee,box_name,amount,s_kind,mostalem,memo,id_ky,yr,branch_id,user_add,date_add,lok,gor_id,gor_id_ky) values (@s_code,@s_date,@s_time,@ac_code,@ac_name,@namee,@box_name,@amount,@s_kind,@mostalem,@memo,@id_ky,@yr,@branch_id,@user_add,@date_add,@lok,@gor_id,@gor_id_ky)", Conn)
                 add_params(cmd)
-                cmd.Parameters.Add("@user_add", SqlDbType.NVarChar).Value = user_add.Text
-                cmd.Parameters.Add("@date_add", SqlDbType.DateTime).Value = If(IsDate(date_add.Text), CDate(date_add.Text), Date.Now)
-                cmd.Parameters.Add("@lok", SqlDbType.Bit).Value = False
-                cmd.Parameters.Add("@gor_id", SqlDbType.Int).Value = 0
-                cmd.Parameters.Add("@gor_id_ky", SqlDbType.NVarChar).Value = ""
-                Conn.Open()
-                cmd.ExecuteNonQuery()
-                Conn.Close()
             Else
-                Dim cmd As New SqlCommand("UPDATE sarf SET s_code=@s_code,s_date=@s_date,s_time=@s_time,ac_code=@ac_code,ac_name=@ac_name,namee=@namee,box_name=@box_name,amount=@amount,s_kind=@s_kind,mostalem=@mostalem,memo=@memo,yr=@yr,branch_id=@branch_id WHERE id_ky=@id_ky", Conn)
+                cmd = New SqlCommand("UPDATE sarf SET s_code=@s_code,s_date=@s_date,s_time=@s_time,ac_code=@ac_code,ac_name=@ac_name,namee=@namee,box_name=@box_name,amount=@amount,s_kind=@s_kind,mostalem=@mostalem,memo=@memo,yr=@yr,branch_id=@branch_id WHERE id_ky=@id_ky", Conn)
                 add_params(cmd)
-                Conn.Open()
-                cmd.ExecuteNonQuery()
-                Conn.Close()
             End If
+            oto.Text = save_voucher(cmd, "sarf", id_ky.Text, hala.Text = "new", user_add.Text, date_add.Text)
             Dim kind As String = If(hala.Text = "new", "حفظ جديد", "حفظ تعديل")
             cls_audit.Insert_audit(Date.Today, Date.Now, My.Settings.user_in, c_Branch_Id, SystemInformation.ComputerName, "نقر", "سند صرف", kind, s_code.Text, "")
             If hala.Text = "new" Then
@@ -153,11 +132,6 @@ Public Class sarf
             Else
                 msgbox_save2n("تم التعديل بنجاح  ")
             End If
-            Dim c As New SqlCommand("SELECT oto FROM sarf WHERE id_ky=@id_ky", Conn)
-            c.Parameters.AddWithValue("@id_ky", id_ky.Text)
-            Conn.Open()
-            oto.Text = NZ(c.ExecuteScalar()).ToString
-            Conn.Close()
             hala.Text = "view"
             hala2.Text = "عرض"
             set_edit(False)
@@ -166,19 +140,6 @@ Public Class sarf
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى An unknown error occurred while storing the data. Please check and try again ")
         End Try
     End Sub
-
-    Private Function code_taken() As Boolean
-        Dim sql As String = "SELECT count(oto) as id FROM sarf WHERE s_code=@s_code and branch_id=@branch_id"
-        If General_u_fasl Then sql &= " and yr=@yr"
-        Dim cmd As New SqlCommand(sql, Conn)
-        cmd.Parameters.Add("@s_code", SqlDbType.Int).Value = CInt(Val(s_code.Text))
-        cmd.Parameters.Add("@branch_id", SqlDbType.Int).Value = c_Branch_Id
-        cmd.Parameters.Add("@yr", SqlDbType.Int).Value = curnt_year
-        Conn.Open()
-        Dim n As Integer = CInt(NZ(cmd.ExecuteScalar()))
-        Conn.Close()
-        Return n > 0
-    End Function
 
     Private Sub add_params(ByVal cmd As SqlCommand)
         cmd.Parameters.Add("@s_code", SqlDbType.Int).Value = CInt(Val(s_code.Text))

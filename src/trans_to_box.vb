@@ -31,7 +31,7 @@ Public Class trans_to_box
     ''' </summary>
     Public Sub maxid_trans()
         fill_boxes()
-        s_code.Text = next_code()
+        s_code.Text = next_code("trans")
         id_ky.Text = System.Guid.NewGuid.ToString
         oto.Text = ""
         from_box.Text = Branch_Branche_CashBoxName
@@ -40,18 +40,6 @@ Public Class trans_to_box
         memo.Text = ""
         set_edit(True)
     End Sub
-
-    Private Function next_code() As Integer
-        Dim sql As String = "SELECT max(s_code) as id FROM trans WHERE branch_id=@branch_id"
-        If General_u_fasl Then sql &= " and yr=@yr"
-        Dim cmd As New SqlCommand(sql, Conn)
-        cmd.Parameters.Add("@branch_id", SqlDbType.Int).Value = c_Branch_Id
-        cmd.Parameters.Add("@yr", SqlDbType.Int).Value = curnt_year
-        Conn.Open()
-        Dim v As Object = cmd.ExecuteScalar()
-        Conn.Close()
-        Return CInt(NZ(v)) + 1
-    End Function
 
     ''' <summary>
     ''' Shows the transfer that SQLstr_trans selects, in view mode.
@@ -112,25 +100,16 @@ Public Class trans_to_box
             Exit Sub
         End If
         Try
+            Dim cmd As SqlCommand
             If hala.Text = "new" Then
-                If CInt(Val(s_code.Text)) < 1 Or code_taken() Then s_code.Text = next_code()
-                Dim cmd As New SqlCommand("INSERT INTO trans (s_code,s_date,s_time,from_box,to_box,amount,memo,id_ky,yr,branch_id,user_add,date_add,lok,gor_id,gor_id_ky) values (@s_code,@s_date,@s_time,@from_box,@to_box,@amount,@memo,@id_ky,@yr,@branch_id,@user_add,@date_add,@lok,@gor_id,@gor_id_ky)", Conn)
+                If CInt(Val(s_code.Text)) < 1 Or code_taken("trans", CInt(Val(s_code.Text))) Then s_code.Text = next_code("trans")
+                cmd = New SqlCommand("INSERT INTO trans (s_code,s_date,s_time,from_box,to_box,amount,memo,id_ky,yr,branch_id,user_add,date_add,lok,gor_id,gor_id_ky) values (@s_code,@s_date,@s_time,@from_box,@to_box,@amount,@memo,@id_ky,@yr,@branch_id,@user_add,@date_add,@lok,@gor_id,@gor_id_ky)", Conn)
                 add_params(cmd)
-                cmd.Parameters.Add("@user_add", SqlDbType.NVarChar).Value = user_add.Text
-                cmd.Parameters.Add("@date_add", SqlDbType.DateTime).Value = If(IsDate(date_add.Text), CDate(date_add.Text), Date.Now)
-                cmd.Parameters.Add("@lok", SqlDbType.Bit).Value = False
-                cmd.Parameters.Add("@gor_id", SqlDbType.Int).Value = 0
-                cmd.Parameters.Add("@gor_id_ky", SqlDbType.NVarChar).Value = ""
-                Conn.Open()
-                cmd.ExecuteNonQuery()
-                Conn.Close()
             Else
-                Dim cmd As New SqlCommand("UPDATE trans SET s_code=@s_code,s_date=@s_date,s_time=@s_time,from_box=@from_box,to_box=@to_box,amount=@amount,memo=@memo,yr=@yr,branch_id=@branch_id WHERE id_ky=@id_ky", Conn)
+                cmd = New SqlCommand("UPDATE trans SET s_code=@s_code,s_date=@s_date,s_time=@s_time,from_box=@from_box,to_box=@to_box,amount=@amount,memo=@memo,yr=@yr,branch_id=@branch_id WHERE id_ky=@id_ky", Conn)
                 add_params(cmd)
-                Conn.Open()
-                cmd.ExecuteNonQuery()
-                Conn.Close()
             End If
+            oto.Text = save_voucher(cmd, "trans", id_ky.Text, hala.Text = "new", user_add.Text, date_add.Text)
             Dim kind As String = If(hala.Text = "new", "حفظ جديد", "حفظ تعديل")
             cls_audit.Insert_audit(Date.Today, Date.Now, My.Settings.user_in, c_Branch_Id, SystemInformation.ComputerName, "نقر", "تحويل بين الصناديق", kind, s_code.Text, "")
             If hala.Text = "new" Then
@@ -138,11 +117,6 @@ Public Class trans_to_box
             Else
                 msgbox_save2n("تم التعديل بنجاح  ")
             End If
-            Dim c As New SqlCommand("SELECT oto FROM trans WHERE id_ky=@id_ky", Conn)
-            c.Parameters.AddWithValue("@id_ky", id_ky.Text)
-            Conn.Open()
-            oto.Text = NZ(c.ExecuteScalar()).ToString
-            Conn.Close()
             hala.Text = "view"
             hala2.Text = "عرض"
             set_edit(False)
@@ -151,19 +125,6 @@ Public Class trans_to_box
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى An unknown error occurred while storing the data. Please check and try again ")
         End Try
     End Sub
-
-    Private Function code_taken() As Boolean
-        Dim sql As String = "SELECT count(oto) as id FROM trans WHERE s_code=@s_code and branch_id=@branch_id"
-        If General_u_fasl Then sql &= " and yr=@yr"
-        Dim cmd As New SqlCommand(sql, Conn)
-        cmd.Parameters.Add("@s_code", SqlDbType.Int).Value = CInt(Val(s_code.Text))
-        cmd.Parameters.Add("@branch_id", SqlDbType.Int).Value = c_Branch_Id
-        cmd.Parameters.Add("@yr", SqlDbType.Int).Value = curnt_year
-        Conn.Open()
-        Dim n As Integer = CInt(NZ(cmd.ExecuteScalar()))
-        Conn.Close()
-        Return n > 0
-    End Function
 
     Private Sub add_params(ByVal cmd As SqlCommand)
         cmd.Parameters.Add("@s_code", SqlDbType.Int).Value = CInt(Val(s_code.Text))

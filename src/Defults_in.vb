@@ -11,52 +11,55 @@ Public Class Defults_in
         ListView1.Items.Clear()
 
         Conn.Open()
+        Try
 
-        Dim Sqlcmd As SqlCommand
-        Dim da As SqlDataAdapter
-        Dim dt As DataSet
-        Dim X As String = String.Empty
+            Dim Sqlcmd As SqlCommand
+            Dim da As SqlDataAdapter
+            Dim dt As DataSet
+            Dim X As String = String.Empty
 
-        ' Tkind.Text must be set to "Branch", "Box" or "Stor" before the form loads; the designer
-        ' default "0" matches no case and leaves X empty.
-        Select Case Tkind.Text
-
-
-            Case "Branch"
+            ' Tkind.Text must be set to "Branch", "Box" or "Stor" before the form loads; the designer
+            ' default "0" matches no case and leaves X empty.
+            Select Case Tkind.Text
 
 
-                ' Each query aliases its columns as ID and Name because the loop below reads them
-                ' by those names.
-                X = "SELECT branch_id as ID , Branche_copmpany_a  as Name from Branche_props "
+                Case "Branch"
 
 
-            Case "Box"
-                X = "SELECT ac_code as ID , ac_name as Name From acounts where ac_kind='صندوق'"
-            Case "Stor"
+                    ' Each query aliases its columns as ID and Name because the loop below reads them
+                    ' by those names.
+                    X = "SELECT branch_id as ID , Branche_copmpany_a  as Name from Branche_props "
 
-                X = "SELECT stor_id as ID ,stor_name as Name From stors "
 
-        End Select
+                Case "Box"
+                    X = "SELECT ac_code as ID , ac_name as Name From acounts where ac_kind='صندوق'"
+                Case "Stor"
 
-        Sqlcmd = New SqlCommand(X, Conn)
-        da = New SqlDataAdapter(Sqlcmd)
-        dt = New DataSet
-        da.Fill(dt, "Table")
+                    X = "SELECT stor_id as ID ,stor_name as Name From stors "
 
-        Dim i As Integer
-        Dim x0 As Integer
-        i = 0
-        x0 = 0
-        For i = 0 To dt.Tables(0).Rows.Count - 1
-            Dim Strings(4) As String
-            Strings(0) = dt.Tables(0).Rows(i).Item("ID").ToString
-            Strings(1) = dt.Tables(0).Rows(i).Item("Name").ToString
-            Dim atit As New ListViewItem(Strings)
+            End Select
 
-            ListView1.Items.Add(atit)
+            Sqlcmd = New SqlCommand(X, Conn)
+            da = New SqlDataAdapter(Sqlcmd)
+            dt = New DataSet
+            da.Fill(dt, "Table")
 
-        Next
-        Conn.Close()
+            Dim i As Integer
+            Dim x0 As Integer
+            i = 0
+            x0 = 0
+            For i = 0 To dt.Tables(0).Rows.Count - 1
+                Dim Strings(4) As String
+                Strings(0) = dt.Tables(0).Rows(i).Item("ID").ToString
+                Strings(1) = dt.Tables(0).Rows(i).Item("Name").ToString
+                Dim atit As New ListViewItem(Strings)
+
+                ListView1.Items.Add(atit)
+
+            Next
+        Finally
+            Conn.Close()
+        End Try
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click

@@ -67,8 +67,8 @@ Public Class DocsImage
         If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             e.Paint(e.CellBounds, DataGridViewPaintParts.All)
             Dim image As Bitmap = My.Resources.delete
-            Dim icon As Icon = Icon.FromHandle(image.GetHicon())
-            e.Graphics.DrawIcon(icon, e.CellBounds.Left + 9, e.CellBounds.Top + 3)
+            e.Graphics.DrawImage(image, e.CellBounds.Left + 9, e.CellBounds.Top + 3)
+            image.Dispose()
             e.Handled = True
         End If
 
@@ -76,8 +76,8 @@ Public Class DocsImage
         If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 Then
             e.Paint(e.CellBounds, DataGridViewPaintParts.All)
             Dim image As Bitmap = My.Resources.view
-            Dim icon As Icon = Icon.FromHandle(image.GetHicon())
-            e.Graphics.DrawIcon(icon, e.CellBounds.Left + 22, e.CellBounds.Top + 3)
+            e.Graphics.DrawImage(image, e.CellBounds.Left + 22, e.CellBounds.Top + 3)
+            image.Dispose()
             e.Handled = True
         End If
     End Sub
@@ -88,6 +88,7 @@ Public Class DocsImage
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.ColumnIndex < 0 OrElse e.RowIndex < 0 Then Return
         If DataGridView1.Columns(e.ColumnIndex).Name = "col4" Then
             txt_FileName.Text = DataGridView1.Rows(e.RowIndex).Cells("FileName").Value.ToString
             txt_FileNameUniques.Text = DataGridView1.Rows(e.RowIndex).Cells("FileNameUnique").Value.ToString
@@ -143,7 +144,10 @@ Public Class DocsImage
         Dim oDR As SqlDataReader
         oDR = oCommand.ExecuteReader
 
-        oDR.Read()
+        If Not oDR.Read() Then
+            Conn.Close()
+            Exit Sub
+        End If
 
         txt_autoId.Text = oDR("autoId").ToString
         txt_FileName.Text = oDR("FileName").ToString
@@ -170,7 +174,9 @@ Public Class DocsImage
     Public Sub picedit()
         ' Any failure while loading the preview is skipped silently.
         On Error Resume Next
+        Dim oldImage As Image = Pic1.Image
         Pic1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         If String.IsNullOrEmpty(txt_FileNameUniques.Text) Then
         Else
@@ -242,7 +248,7 @@ Public Class DocsImage
 
 
             If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-                IO.File.Copy(txt_FileNameUniques.Text, SaveFileDialog1.FileName)
+                IO.File.Copy(txt_FileNameUniques.Text, SaveFileDialog1.FileName, True)
             End If
 
         End If

@@ -226,6 +226,7 @@ Partial Public Class GeneralProps
             ' This is reached only after the UPDATE succeeds.
             Insert_audit(Date.Today, Date.Now, My.Settings.user_in, c_Branch_Id, SystemInformation.ComputerName, "نقر", "إعدادات البرنامج-الإيضاحات", "حفظ تعديل", "", "")
         Catch ex As Exception
+            msgbox_f0("قم بتعديل الإعدادات والحفظ مره أخرى ")
             Conn.Close()
         End Try
     End Sub
@@ -309,7 +310,7 @@ Partial Public Class GeneralProps
         Dim W As String = ""
         Try
             Dim d As String
-            d = "SELECT max(ac_code) as id FROM acounts  where ac_kind='صندوق'"
+            d = "SELECT max(CONVERT(BIGINT, ac_code)) as id FROM acounts  where ac_kind='صندوق'"
             Dim cmd As SqlCommand
             cmd = New SqlCommand(d, Conn)
             Conn.Open()
@@ -419,10 +420,10 @@ Partial Public Class GeneralProps
             msgbox_f0("لايمكن حذف كل الصناديق : قم بإنشاء صندوق آخر ثم قم بحذف هذا الصندوق ")
             Exit Sub
         End If
-        If box_list.SelectedItems.Count > 0 Then
+        If Not String.IsNullOrEmpty(a2.Text) Then
             ' A row in un_dell with this box's name means there are movements on it, so it cannot
             ' be deleted.
-            If Not IsDBNull(LookupValue("ac_name", "un_dell", "ac_name=@p0", box_list.SelectedItems(0).SubItems(1).Text)) Then
+            If Not IsDBNull(LookupValue("ac_name", "un_dell", "ac_name=@p0", LookupValue("ac_name", "acounts", "id_nom=@p0", a2.Text).ToString)) Then
                 msgbox_f0("لا يمكن حذف هذا الصندوق لوجود حركات تمت عليه")
                 Exit Sub
             End If

@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 Public Class ad_box2
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        ' Only null or empty is refused, so a name of spaces passes.
-        If String.IsNullOrEmpty(box_name.Text) Then
+        ' A null, empty or whitespace-only name is refused.
+        If String.IsNullOrWhiteSpace(box_name.Text) Then
             msgbox_f0("لا يمكن ترك اسم الصندوق فارغا ")
         Else
             ' hala.Text picks the mode: "new", the designer default, inserts and "edit" updates.

@@ -3,8 +3,8 @@ Public Class ad_units
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim SQL As String
         Dim Cmd As SqlClient.SqlCommand
-        ' A name of only spaces passes this check.
-        If String.IsNullOrEmpty(unit_name.Text) Then
+        ' A name of only spaces is rejected by this check.
+        If String.IsNullOrWhiteSpace(unit_name.Text) Then
 
             msgbox_f0("لا يمكن ترك اسم المخزن / الفرع فارغا ")
             Exit Sub

@@ -99,10 +99,10 @@ Public Class all_branches
         ElseIf ListView1.Items.Count = 1 Then
             msgbox_f0("لايمكن حذف كل الفروع : قم بإنشاء مخزن آخر ثم قم بحذف هذا المخزن ")
         Else
-            If ListView1.SelectedItems.Count > 0 Then
+            If Not String.IsNullOrEmpty(oto.Text) Then
                 ' A non-null lookup in chek_dell means movements exist for this branch id, so the
                 ' delete stops here.
-                If Not IsDBNull(DLookup("branch_id", "chek_dell", "branch_id='" & SqlStringLiteral(ListView1.SelectedItems(0).SubItems(1).Text) & "'")) Then
+                If Not IsDBNull(DLookup("branch_id", "chek_dell", "branch_id='" & SqlStringLiteral(Branch_Id.Text) & "'")) Then
                     msgbox_f0("لا يمكن حذف هذا الفرع لوجود حركات تمت عليه")
                     Exit Sub
                 End If
@@ -125,6 +125,7 @@ Public Class all_branches
                         msgbox_save2n("تم حذف الفرع الذي اخترته")
                         Button9.PerformClick()
                     End If
+                    Conn.Close()
 
 
                     ' This runs after the DELETE whether or not a row matched, and removes
@@ -160,6 +161,8 @@ Public Class all_branches
             cmd.ExecuteNonQuery()
             Conn.Close()
         Catch ex As Exception
+            Conn.Close()
+            msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
         End Try
 
 

@@ -82,15 +82,15 @@ Partial Public Class day_movment
                 ' is the next Sunday minus one second, i.e. the end of Saturday, so the range ends
                 ' on Friday.
                 Dim dayOfWeek As Integer = Date.Today.DayOfWeek 'returns 0 for Sunday to 6 for Saturday'
-                Dim firstDay As Date = Date.Today.AddDays(-1 * dayOfWeek)
-                Dim lastDay As Date = Date.Today.AddDays(7 - dayOfWeek).AddSeconds(-1)
+                Dim firstDay As Date = Date.Today.AddDays(-1 * ((dayOfWeek + 1) Mod 7) + 1)
+                Dim lastDay As Date = firstDay.AddDays(7).AddSeconds(-1)
                 date_from.Text = Format(DateAdd(DateInterval.Day, -1, firstDay), "dd/MM/yyyy")
                 date_to.Text = Format(DateAdd(DateInterval.Day, -1, lastDay), "dd/MM/yyyy")
             Case "الشهر الحالي"
-                ' The string is built day first, so CDate must parse it under a day-first culture.
-                ' A 30-day month gives an end day of "30".
-                date_from.Text = CDate("01/" & Month(Date.Today).ToString.PadLeft(2, "0") & "/" & Year(Date.Today))
-                date_to.Text = CDate(Date.DaysInMonth(Date.Now.Year, Date.Now.Month).ToString & "/" & Month(Date.Today).ToString.PadLeft(2, "0") & "/" & Year(Date.Today))
+                ' Built from today's year and month, so it holds in any culture. A 30-day month
+                ' gives an end day of 30.
+                date_from.Text = New Date(Date.Today.Year, Date.Today.Month, 1)
+                date_to.Text = New Date(Date.Today.Year, Date.Today.Month, Date.DaysInMonth(Date.Today.Year, Date.Today.Month))
             Case "العام الحالي"
                 date_from.Text = CDate("01/01/" & Year(Date.Today))
                 date_to.Text = CDate("31/12/" & Year(Date.Today))
@@ -111,16 +111,16 @@ Partial Public Class day_movment
         End Select
         ' With year separation on, both dates must fall in curnt_year. The message shows once even
         ' if both dates are out. Each out-of-range date is then reset to 1 January or 31 December
-        ' of today's calendar year.
+        ' of curnt_year.
         If General_u_fasl = "True" Then
             If Not (Year(date_from.Text) = curnt_year) Or Not (Year(date_to.Text) = curnt_year) Then
                 msgbox_f0("لقد قمت بإختيار فصل السنوات في إعدادات البرنامج لذلك يجب اختيار تاريخ داخل السنة الحالية")
             End If
             If Not (Year(date_from.Text) = curnt_year) Then
-                date_from.Text = CDate("01/01/" & Year(Date.Today))
+                date_from.Text = CDate("01/01/" & curnt_year)
             End If
             If Not (Year(date_to.Text) = curnt_year) Then
-                date_to.Text = CDate("31/12/" & Year(Date.Today))
+                date_to.Text = CDate("31/12/" & curnt_year)
             End If
         End If
     End Sub

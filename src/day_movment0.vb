@@ -26,6 +26,7 @@ Partial Public Class day_movment
         Dim day_m2 As Date = CType(date_to.Text, Date)
         E_DATE = Format(day_m2, "MM/dd/yyyy")
         Dim txt_b1 As String = ""
+        Dim failed As String = ""
         ' An empty branch becomes like '%%', which matches every non-null branch_id, so a blank
         ' field covers all branches. Rows whose branch_id is NULL still fall out. A filled field
         ' must match exactly.
@@ -37,16 +38,24 @@ Partial Public Class day_movment
             txt_b1 = txt_b1 & " and branch_id ='" & branch_id0.Text.Replace("'", "''") & "'"
         End If
 
-        ' Box matching is a substring match on both sides, so an empty box name selects every box.
-        ' A name that is part of another box's name also picks up that other box. The same rule
-        ' holds for every box_name filter below.
-        g1.Text = Dcount("oto", "kabd", "box_name like'%" & box_name0.Text.Replace("'", "''") & "%' and s_date >='" & S_DATE & "' and  s_date <='" & E_DATE & "'" & txt_b1)
+        ' An empty box name selects every box with a non-null box_name; a filled box name must
+        ' match exactly. The same rule holds for every box_name filter below.
+        Dim txt_box As String = ""
+        Dim box_q As String = ""
+        If String.IsNullOrEmpty(box_name0.Text) Then
+            txt_box = " and box_name like '%%'"
+            box_q = " and box_name like '%' + @box_name + '%'"
+        Else
+            txt_box = " and box_name ='" & box_name0.Text.Replace("'", "''") & "'"
+            box_q = " and box_name = @box_name"
+        End If
+        g1.Text = Dcount("oto", "kabd", "s_date >='" & S_DATE & "' and  s_date <='" & E_DATE & "'" & txt_b1 & txt_box)
         ' kabd is totalled on amount0 while sarf below is totalled on amount; the column name
         ' differs per table.
-        g2.Text = Dsum("amount0", "kabd", "box_name like'%" & box_name0.Text.Replace("'", "''") & "%' and s_date >='" & S_DATE & "' and  s_date <='" & E_DATE & "'" & txt_b1)
+        g2.Text = Dsum("amount0", "kabd", "s_date >='" & S_DATE & "' and  s_date <='" & E_DATE & "'" & txt_b1 & txt_box)
 
-        f1.Text = Dcount("oto", "sarf", "box_name like'%" & box_name0.Text.Replace("'", "''") & "%' and s_date >='" & S_DATE & "' and  s_date <='" & E_DATE & "'" & txt_b1)
-        f2.Text = Dsum("amount", "sarf", "box_name like'%" & box_name0.Text.Replace("'", "''") & "%' and s_date >='" & S_DATE & "' and  s_date <='" & E_DATE & "'" & txt_b1)
+        f1.Text = Dcount("oto", "sarf", "s_date >='" & S_DATE & "' and  s_date <='" & E_DATE & "'" & txt_b1 & txt_box)
+        f2.Text = Dsum("amount", "sarf", "s_date >='" & S_DATE & "' and  s_date <='" & E_DATE & "'" & txt_b1 & txt_box)
         Try
             Dim q As String
             ' From here each figure uses its own SqlCommand with @branch_id and @box_name
@@ -59,7 +68,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             ' @branch_id is always added, even when empty, because both branch forms of the text
             ' reference it.
@@ -79,10 +88,11 @@ Partial Public Class day_movment
             Conn.Close()
 
         Catch ex As Exception
-            ' Closing here lets the following blocks open Conn again. The exception is discarded,
-            ' so a failed figure keeps whatever text its label already held, including a value
-            ' from an earlier click.
+            ' Closing here lets the following blocks open Conn again. The last exception's message
+            ' is shown once at the end, since a failed figure keeps whatever text its label
+            ' already held, including a value from an earlier click.
             Conn.Close()
+            failed = ex.Message
         End Try
 
         '###############################################################################################################
@@ -98,7 +108,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -112,6 +122,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -123,7 +134,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -137,6 +148,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -148,7 +160,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -162,6 +174,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
 
 
@@ -176,7 +189,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -190,6 +203,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
 
         Try
@@ -201,7 +215,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -215,6 +229,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -226,7 +241,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
 
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
@@ -241,6 +256,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         Try
             Dim q As String
@@ -251,7 +267,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -265,6 +281,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -277,7 +294,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -291,6 +308,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -302,7 +320,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -316,6 +334,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -327,7 +346,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -341,6 +360,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -352,7 +372,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -366,6 +386,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
 
 
@@ -379,7 +400,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -393,6 +414,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -404,7 +426,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -418,6 +440,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -429,7 +452,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -443,6 +466,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -454,7 +478,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -468,6 +492,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -495,6 +520,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
 
@@ -520,6 +546,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
         Try
@@ -544,6 +571,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '###############################################################################################################
 
@@ -558,7 +586,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -572,6 +600,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
 
         '################################
@@ -584,7 +613,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -598,6 +627,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '################################
         Try
@@ -609,7 +639,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -623,6 +653,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '################################
         Try
@@ -634,7 +665,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -648,6 +679,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '################################
         Try
@@ -660,7 +692,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -674,6 +706,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '################################
         Try
@@ -685,7 +718,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -699,6 +732,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '################################
         Try
@@ -710,7 +744,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -724,6 +758,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '################################
         Try
@@ -735,7 +770,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -749,6 +784,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         ' Net tax is sales tax minus sales-return tax minus purchase tax plus purchase-return tax,
         ' e.g. 100 - 10 - 60 + 5 = 35. It reads the label text back, so all four labels must hold
@@ -776,7 +812,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
             Dim Cmd As New SqlCommand(q, Conn)
             Cmd.Parameters.AddWithValue("@branch_id", branch_id0.Text)
             Cmd.Parameters.AddWithValue("@box_name", box_name0.Text)
@@ -790,6 +826,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         '################################
         Try
@@ -802,7 +839,7 @@ Partial Public Class day_movment
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id = @branch_id"
             End If
-            q &= " and box_name like '%' + @box_name + '%'"
+            q &= box_q
 
 
             Dim Cmd As New SqlCommand(q, Conn)
@@ -818,6 +855,7 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         Try
             Dim q As String
@@ -828,7 +866,11 @@ Partial Public Class day_movment
             q &= " and s_kind ='مصروفات عمومية وإدارية'"
             ' The sarf columns are qualified here; the branch filter that follows uses the same
             ' empty-or-exact rule as elsewhere.
-            q &= " and sarf.box_name like '%' + @box_name + '%'"
+            If String.IsNullOrEmpty(box_name0.Text) Then
+                q &= " and sarf.box_name like '%' + @box_name + '%'"
+            Else
+                q &= " and sarf.box_name = @box_name"
+            End If
             If String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id like '%' + @branch_id + '%'"
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then
@@ -848,11 +890,13 @@ Partial Public Class day_movment
 
         Catch ex As Exception
             Conn.Close()
+            failed = ex.Message
         End Try
         ' Net profit is the sales sf_reph total minus the returns sf_reph total minus the expense
         ' total, e.g. 500 - 50 - 120 = 330. Like the tax line, it needs numeric text in all three
         ' labels and sits outside any Try.
         rep_safi.Text = NZ(CType(rep_sale.Text, Double) - CType(rep_re_sale.Text, Double) - CType(mas.Text, Double))
+        If failed <> "" Then MsgBox(failed)
         '###############################################################################################################
     End Sub
 End Class

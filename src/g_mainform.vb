@@ -51,10 +51,12 @@ Public Class g_mainform
             ' The request is synchronous on the UI thread, so Load waits for the server. A network
             ' failure raises out of Load.
             Dim sr As New System.IO.StreamReader(client.OpenRead(link))
-            webversion = sr.ReadToEnd()
+            webversion = sr.ReadToEnd().Replace(vbCrLf, "").Replace(vbLf, "")
+            sr.Close()
+            client.Dispose()
             ' This is an exact text comparison, so any difference counts as a newer release, not
-            ' only a higher number. The web text keeps its own line breaks, while the local text
-            ' has CRLF removed.
+            ' only a higher number. Line breaks are removed from both the web text and the local
+            ' text.
             If vers <> webversion Then
                 msgbox_f0("يوجد إصدار أحدث على الموقع وتم تحديث قاعدة البيانات .. يفضل التحديث لأخر إصدار" & vbCrLf & "سيتم نقلك إلى شاشة التحديثات")
                 Dim fo As New hawel
@@ -209,10 +211,9 @@ Public Class g_mainform
         End If
 
         kashf_h.Show()
-        ' CDate parses "01/MM/yyyy" with the current culture's date order, so this gives the first
-        ' of the month only where the day comes first. For month 3 of year Y the text is
-        ' "01/03/Y".
-        kashf_h.from_date.Text = CDate("01/" & DateAndTime.Month(Date.Today).ToString.PadLeft(2, "0") & "/" & DateAndTime.Year(Date.Today))
+        ' The start date is built from today's year and month, so it is the first of the month in
+        ' any culture.
+        kashf_h.from_date.Text = New Date(Date.Today.Year, Date.Today.Month, 1)
         kashf_h.to_date.Text = Date.Today
         ' report_kind picks the variant: "master" here, "detail" for the item-level statements,
         ' and "box" for the cash-box statement.
@@ -227,7 +228,7 @@ Public Class g_mainform
 
         End If
         kashf_h.Show()
-        kashf_h.from_date.Text = CDate("01/" & DateAndTime.Month(Date.Today).ToString.PadLeft(2, "0") & "/" & DateAndTime.Year(Date.Today))
+        kashf_h.from_date.Text = New Date(Date.Today.Year, Date.Today.Month, 1)
         kashf_h.to_date.Text = Date.Today
         kashf_h.A_M.Text = ""
         kashf_h.report_kind.Text = "detail"
@@ -401,12 +402,11 @@ Public Class g_mainform
         End If
         all_tax.MdiParent = Me
         all_tax.reng.Text = "الشهر الحالي"
-        ' This covers the first to the last day of the current month and relies on the same
-        ' day-first parsing as the statements.
-        all_tax.date_from.Text = CDate("01/" & DateAndTime.Month(Date.Today).ToString.PadLeft(2, "0") & "/" & DateAndTime.Year(Date.Today))
+        ' This covers the first to the last day of the current month, in any culture.
+        all_tax.date_from.Text = New Date(Date.Today.Year, Date.Today.Month, 1)
         ' DaysInMonth gives the last day. For example, month 2 gives 29 in a leap year and 28
         ' otherwise.
-        all_tax.date_to.Text = CDate(Date.DaysInMonth(Date.Now.Year, Date.Now.Month) & "/" & DateAndTime.Month(Date.Today).ToString.PadLeft(2, "0") & "/" & DateAndTime.Year(Date.Today))
+        all_tax.date_to.Text = New Date(Date.Today.Year, Date.Today.Month, Date.DaysInMonth(Date.Today.Year, Date.Today.Month))
         all_tax.Show()
     End Sub
 
@@ -683,7 +683,7 @@ Public Class g_mainform
 
         End If
         kashf_h.Show()
-        kashf_h.from_date.Text = CDate("01/" & DateAndTime.Month(Date.Today).ToString.PadLeft(2, "0") & "/" & DateAndTime.Year(Date.Today))
+        kashf_h.from_date.Text = New Date(Date.Today.Year, Date.Today.Month, 1)
         kashf_h.to_date.Text = Date.Today
         kashf_h.report_kind.Text = "detail"
         ' "Moared" in A_M is the only thing that separates this entry from the customer item-level

@@ -86,7 +86,9 @@ Public Class inv_kind_f
 
         ' Cleared first so that a failed load leaves the preview blank instead of showing the
         ' previous template.
+        Dim oldImg As Image = Pic1.Image
         Pic1.Image = Nothing
+        If oldImg IsNot Nothing Then oldImg.Dispose()
         Pic1.Image = Image.FromFile(Application.StartupPath & "\inv_kind_imag\" & DLookup("img_name", "inv_kind", "oto='" & Text2.Text & "'"))
         descr.Text = DLookup("descr", "inv_kind", "kind='" & list1.SelectedItem & "' and k_name='" & list2.SelectedItems(0).Text & "'")
     End Sub

@@ -10,8 +10,8 @@ Public Class kashf_h_Box
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         ' ac_code is disabled, so only the account picker behind Button1 can fill it.
         If String.IsNullOrEmpty(ac_code.Text) Or
-            String.IsNullOrEmpty(from_date.Text) Or
-            String.IsNullOrEmpty(to_date.Text) Then
+            String.IsNullOrEmpty(from_date.Text.Replace("/", "").Trim()) Or
+            String.IsNullOrEmpty(to_date.Text.Replace("/", "").Trim()) Then
             msgbox_f0("يجب كتابة معايير كشف الحساب")
         Else
             print_list()
@@ -95,8 +95,10 @@ Public Class kashf_h_Box
             ' Quotes are doubled because the Dsum criteria are built as literal SQL text, unlike
             ' the parameterized query above.
             Dim box_name As String = ac_name.Text.Replace("'", "''")
-            n1 = Dsum("amount0", "harakat2", "box_name= '" & box_name & "' and s_date >='" & from_ddate & "' and  s_date <='" & to_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'")
-            n2 = Dsum("amount", "harakat2", "box_name= '" & box_name & "' and s_date >='" & from_ddate & "' and  s_date <='" & to_ddate & "'and branch_id ='" & GlobalVariables.c_Branch_Id & "'")
+            Dim yr_cond As String = ""
+            If GlobalVariables.General_u_fasl = ("True") Then yr_cond = " and yr ='" & GlobalVariables.curnt_year & "'"
+            n1 = Dsum("amount0", "harakat2", "box_name= '" & box_name & "' and s_date >='" & from_ddate & "' and  s_date <='" & to_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & yr_cond)
+            n2 = Dsum("amount", "harakat2", "box_name= '" & box_name & "' and s_date >='" & from_ddate & "' and  s_date <='" & to_ddate & "'and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & yr_cond)
             ' Opening totals cover every movement of this box and branch dated before the start
             ' date.
             t1 = Dsum("amount0", "harakat2", "box_name= '" & box_name & "' and s_date <'" & from_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & If(GlobalVariables.General_u_fasl, " and yr ='" & GlobalVariables.curnt_year & "'", ""))

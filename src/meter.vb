@@ -13,7 +13,7 @@ Public Class meter
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim x As Integer
-        x = RandomNumber(1, 360)
+        x = RandomNumber(360, 1)
         MsgBox(x)
     End Sub
     Function RandomNumber(ByVal MaxValue As Long, Optional ByVal MinValue As Long = 0) As Object

@@ -158,27 +158,30 @@ Module Mod2
         sqlcom = New SqlCommand("SELECT " & SearchFld & " FROM " & SearchTbl & " WHERE " & SearchCriteria, mod_main.Conn)
 
         mod_main.Conn.Open()
-        ' Create DataReader from command.
-        myRd = sqlcom.ExecuteReader
-        ' Remove enclosing square brackets around field name.
-        If Left(SearchFld, 1) = "[" Then
-            SearchFld = Right(SearchFld, Len(SearchFld) - 1)
-        End If
-        If Right(SearchFld, 1) = "]" Then
-            SearchFld = Left(SearchFld, Len(SearchFld) - 1)
-        End If
-        ' Read record, so DataReader can get values.
-        If myRd.Read Then
-            ' Get value for specified field.
+        Try
+            ' Create DataReader from command.
+            myRd = sqlcom.ExecuteReader
+            ' Remove enclosing square brackets around field name.
+            If Left(SearchFld, 1) = "[" Then
+                SearchFld = Right(SearchFld, Len(SearchFld) - 1)
+            End If
+            If Right(SearchFld, 1) = "]" Then
+                SearchFld = Left(SearchFld, Len(SearchFld) - 1)
+            End If
+            ' Read record, so DataReader can get values.
+            If myRd.Read Then
+                ' Get value for specified field.
 
-            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
-        End If
-        ' Return desired value.
-        DLookup3 = varReturn
+                varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
+            End If
+            ' Return desired value.
+            DLookup3 = varReturn
 
 
-        ' Close DataReader object.
-        mod_main.Conn.Close()
+            ' Close DataReader object.
+        Finally
+            mod_main.Conn.Close()
+        End Try
 
     End Function
 
@@ -327,11 +330,11 @@ Module Mod2
         Dim DS As New DataSet
         Dim CMD As New OleDb.OleDbCommand("SELECT DISTINCT " & fld & " FROM " & TblName & " WHERE " & SearchCriteria, ConnAcc)
 
-        Conn.Open()
+        ConnAcc.Open()
         Dim DA As New OleDb.OleDbDataAdapter(CMD)
         DS.Clear()
         DA.Fill(DS, TblName)
-        Conn.Close()
+        ConnAcc.Close()
         LockupEdit.Properties.DataSource = DS.Tables(0)
         LockupEdit.Properties.DisplayMember = ValMem
         LockupEdit.Properties.ValueMember = ValMem
@@ -374,7 +377,7 @@ Module Mod2
         If myRd.Read Then
 
 
-            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
+            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal("id")) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal("id")))
         End If
 
         Dmaxint = varReturn
@@ -408,7 +411,7 @@ Module Mod2
         If myRd.Read Then
 
 
-            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
+            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal("id")) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal("id")))
         End If
 
         Dmax2 = varReturn
@@ -443,7 +446,7 @@ Module Mod2
         If myRd.Read Then
 
 
-            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
+            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal("id")) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal("id")))
         End If
 
         Dcount2 = varReturn
@@ -477,7 +480,7 @@ Module Mod2
         If myRd.Read Then
 
 
-            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
+            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal("id")) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal("id")))
         End If
 
         Dcount3 = varReturn
@@ -545,7 +548,7 @@ Module Mod2
         If myRd.Read Then
 
 
-            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
+            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal("id")) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal("id")))
         End If
 
         Dmin2 = varReturn
@@ -578,7 +581,7 @@ Module Mod2
         If myRd.Read Then
 
 
-            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
+            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal("id")) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal("id")))
         End If
 
         Dmin2Acc = varReturn
@@ -612,7 +615,7 @@ Module Mod2
         If myRd.Read Then
 
 
-            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
+            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal("id")) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal("id")))
         End If
 
         Dmaxd = varReturn
@@ -646,7 +649,7 @@ Module Mod2
         If myRd.Read Then
 
 
-            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
+            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal("id")) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal("id")))
         End If
 
         Dmax3 = varReturn
@@ -1011,26 +1014,29 @@ Module Mod2
 
         sqlcom = New SqlCommand("SELECT min(" & SearchFld & ") as id FROM " & SearchTbl, Conn)
         Conn.Open()
+        Try
 
-        myRd = sqlcom.ExecuteReader
-        If Left(SearchFld, 1) = "[" Then
+            myRd = sqlcom.ExecuteReader
+            If Left(SearchFld, 1) = "[" Then
 
-            SearchFld = Right(SearchFld, Len(SearchFld) - 1)
-        End If
-        If Right(SearchFld, 1) = "]" Then
-            SearchFld = Left(SearchFld, Len(SearchFld) - 1)
-        End If
+                SearchFld = Right(SearchFld, Len(SearchFld) - 1)
+            End If
+            If Right(SearchFld, 1) = "]" Then
+                SearchFld = Left(SearchFld, Len(SearchFld) - 1)
+            End If
 
-        If myRd.Read Then
-
-
-            varReturn = IIf(myRd.GetValue(myRd.GetOrdinal(SearchFld)) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal(SearchFld)))
-        End If
-
-        Dmin_date = varReturn
+            If myRd.Read Then
 
 
-        Conn.Close()
+                varReturn = IIf(myRd.GetValue(myRd.GetOrdinal("id")) Is Nothing, "", myRd.GetValue(myRd.GetOrdinal("id")))
+            End If
+
+            Dmin_date = varReturn
+
+
+        Finally
+            Conn.Close()
+        End Try
 
     End Function
     Public Function StringToHex(ByVal text As String) As String

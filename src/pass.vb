@@ -83,7 +83,7 @@ Public Class pass
         Dim safeName As String = uname.Text.Replace("'", "''")
 
         Try
-            If String.IsNullOrEmpty(CStr(DLookup("yr", "user_year", "U_username='" & safeName & "' and yr='" & yr_in.Text & "'"))) Then
+            If String.IsNullOrEmpty(CStr(DLookup("yr", "user_year", "U_username='" & safeName & "' and yr='" & yr_in.Text.Replace("'", "''") & "'"))) Then
                 Mod2.msgbox_f0("0السنة المالية المحددة غير متاحة للمستخدم الذي اخترته")
                 Conn.Close()
                 Return
@@ -273,6 +273,7 @@ Public Class pass
                     Conn.Close()
                     Mod2.msgbox_f0("بعد إعادة الربط ربما تحتاج إغلاق البرنامج وفتحه مره أخرى ")
                     MsgBox(ex.ToString)
+                    Exit Sub
                 End Try
 
                 Try
@@ -334,6 +335,8 @@ Public Class pass
                     Conn.Close()
                 Catch ex As Exception
                     Conn.Close()
+                    MsgBox(ex.ToString)
+                    Exit Sub
                 End Try
 
                 Try
@@ -381,6 +384,8 @@ Public Class pass
 
                 Catch ex As Exception
                     Conn.Close()
+                    MsgBox(ex.ToString)
+                    Exit Sub
                 End Try
                 Try
                     inv_kind = ""
@@ -417,17 +422,21 @@ Public Class pass
 
                 Catch ex As Exception
                     Conn.Close()
-                    Dim sqluser As String = "INSERT INTO logs (ip,m_name,date_time,msg,apr,loc)values (@ip,@m_name,@date_time,@msg,@apr,@loc)"
-                    Dim cmd8 As New SqlCommand(sqluser, Conn)
-                    Conn.Open()
-                    cmd8.Parameters.Add("@ip", SqlDbType.NVarChar).Value = ("")
-                    cmd8.Parameters.Add("@m_name", SqlDbType.NVarChar).Value = My.Computer.Name
-                    cmd8.Parameters.Add("@date_time", SqlDbType.DateTime).Value = DateTime.Now
-                    cmd8.Parameters.Add("@msg", SqlDbType.NVarChar).Value = ""
-                    cmd8.Parameters.Add("@apr", SqlDbType.Bit).Value = False
-                    cmd8.Parameters.Add("@loc", SqlDbType.Bit).Value = False
-                    cmd8.ExecuteNonQuery()
-                    Conn.Close()
+                    Try
+                        Dim sqluser As String = "INSERT INTO logs (ip,m_name,date_time,msg,apr,loc)values (@ip,@m_name,@date_time,@msg,@apr,@loc)"
+                        Dim cmd8 As New SqlCommand(sqluser, Conn)
+                        Conn.Open()
+                        cmd8.Parameters.Add("@ip", SqlDbType.NVarChar).Value = ("")
+                        cmd8.Parameters.Add("@m_name", SqlDbType.NVarChar).Value = My.Computer.Name
+                        cmd8.Parameters.Add("@date_time", SqlDbType.DateTime).Value = DateTime.Now
+                        cmd8.Parameters.Add("@msg", SqlDbType.NVarChar).Value = ""
+                        cmd8.Parameters.Add("@apr", SqlDbType.Bit).Value = False
+                        cmd8.Parameters.Add("@loc", SqlDbType.Bit).Value = False
+                        cmd8.ExecuteNonQuery()
+                        Conn.Close()
+                    Catch ex2 As Exception
+                        Conn.Close()
+                    End Try
                 End Try
                 Me.Hide()
                 loc.Show()
@@ -458,7 +467,7 @@ Public Class pass
 
                 If Branche_u_use_server_date Then
                     c_def_date = Mod2.server_date()
-                    contorolform.date_def.Text = Format(Date.Today, "dd/MM/yyyy")
+                    contorolform.date_def.Text = Format(CDate(c_def_date), "dd/MM/yyyy")
                     contorolform.DTP1.Value = CDate(contorolform.date_def.Text)
                 Else
                     c_def_date = Date.Today

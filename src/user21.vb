@@ -108,9 +108,10 @@ Public Class user21
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         update_s()
+        If DataSet12.HasChanges Then Exit Sub
         cls_audit.Insert_audit(DateTime.Today, DateTime.Now, My.Settings.user_in, c_Branch_Id, SystemInformation.ComputerName, "نقر", "إعدادات إضافية للمستخدم", "حفظ تعديل", "", "")
         ' The globals change only when the edited user is the signed-in one. Save, audit and close
-        ' still happen for other users, and also when update_s caught an error.
+        ' still happen for other users.
         If uu.Text = My.Settings.user_in Then
             u_v_f1 = v_f1.Checked
             u_v_f2 = v_f2.Checked
@@ -178,7 +179,7 @@ Public Class user21
             Dim objReader3 As SqlDataReader
             objReader3 = SQLCmd3.ExecuteReader
             objReader3.Read()
-            ' Each string converts to Boolean. A null or odd value throws, the empty Catch
+            ' Each string converts to Boolean. A null or odd value throws, the Catch
             ' swallows it, and any remaining boxes keep their designer state.
             cost_view.Checked = objReader3("cost_view").ToString()
             reph_view.Checked = objReader3("reph_view").ToString()
@@ -187,6 +188,7 @@ Public Class user21
             Conn.Close()
 
         Catch ex As Exception
+            Conn.Close()
         End Try
     End Sub
 

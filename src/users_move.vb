@@ -23,6 +23,10 @@ Public Class users_move
     End Sub
     Public Sub fill_all_sale()
         ListView1.Items.Clear()
+        If Not IsDate(date_from.Text) OrElse Not IsDate(date_to.Text) Then
+            MsgBox("تاريخ غير صالح")
+            Exit Sub
+        End If
         ' Closing first resets the shared connection whatever state it was left in; Close on an
         ' already closed connection does nothing.
         mod_main.Conn.Close()
@@ -116,13 +120,13 @@ Public Class users_move
                 date_from.Text = CStr(DateAdd(DateInterval.Day, -1, Date.Today))
                 date_to.Text = CStr(DateAdd(DateInterval.Day, -1, Date.Today))
             Case "الشهر الحالي"
-                ' Built day-first, e.g. month 4 gives "01/04/" plus the year. CDate reads it
-                ' correctly only under a day-first culture; the same holds for every day-first
-                ' string below.
-                date_from.Text = CStr(CDate("01/" & Month(Date.Today).ToString.PadLeft(2, "0"c) & "/" & CStr(Year(Date.Today))))
+                ' The first of this month, in any culture. The year presets below are built
+                ' day-first, e.g. "01/01/" plus the year, and CDate reads them correctly only under
+                ' a day-first culture.
+                date_from.Text = CStr(New Date(Date.Today.Year, Date.Today.Month, 1))
                 ' DaysInMonth gives the month's last day, e.g. 30 for month 4, or 29 for February
                 ' in a leap year.
-                date_to.Text = CStr(CDate(String.Concat(CStr(Date.DaysInMonth(Date.Now.Year, Date.Now.Month)), "/", Month(Date.Today).ToString.PadLeft(2, "0"c), "/", CStr(Year(Date.Today)))))
+                date_to.Text = CStr(New Date(Date.Today.Year, Date.Today.Month, Date.DaysInMonth(Date.Today.Year, Date.Today.Month)))
             Case "العام الحالي"
                 date_from.Text = CStr(CDate("01/01/" & CStr(Year(Date.Today))))
                 date_to.Text = CStr(CDate("31/12/" & CStr(Year(Date.Today))))

@@ -284,7 +284,7 @@ Public Class userscontrol
                 cmds.Parameters.Add("@v_f8", SqlDbType.Bit).Value = False
 
                 cmds.Parameters.Add("@view_user2", SqlDbType.Bit).Value = view_user2.Checked
-                cmds.Parameters.Add("@h_aten", SqlDbType.Bit).Value = False
+                cmds.Parameters.Add("@h_aten", SqlDbType.Bit).Value = h_aten.Checked
                 cmds.Parameters.Add("@rep03", SqlDbType.Bit).Value = rep03.Checked
                 cmds.Parameters.Add("@rep04", SqlDbType.Bit).Value = rep04.Checked
                 cmds.Parameters.Add("@defult_form", SqlDbType.NVarChar).Value = "بلا"
@@ -314,6 +314,7 @@ Public Class userscontrol
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى " & _
                                "An unknown error occurred while storing the data. Please check and try again ")
                 Conn.Close()
+                Exit Sub
             End Try
 
         ElseIf hala.Text = "edit" Then
@@ -374,11 +375,13 @@ Public Class userscontrol
                     msgbox_save2n("تم التعديل على المستخدم بنجاح  ")
                     cls_audit.Insert_audit(Date.Today, Date.Now, My.Settings.user_in, GlobalVariables.c_Branch_Id, SystemInformation.ComputerName, "نقر", "صلاحيات المستخدمين", "حفظ تعديل", "", "")
                 End If
+                Conn.Close()
 
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى " & _
                                "An unknown error occurred while storing the data. Please check and try again ")
                 Conn.Close()
+                Exit Sub
             End Try
         End If
         Save_Barnches()
@@ -462,6 +465,8 @@ Public Class userscontrol
                 Conn.Close()
             Catch
                 Conn.Close()
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                Exit Sub
             End Try
 
             Try
@@ -480,6 +485,7 @@ Public Class userscontrol
                 Next
             Catch ex As Exception
                 Conn.Close()
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             End Try
         End If
     End Sub
@@ -499,6 +505,8 @@ Public Class userscontrol
                 Conn.Close()
             Catch
                 Conn.Close()
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                Exit Sub
             End Try
 
             Try
@@ -517,6 +525,7 @@ Public Class userscontrol
                 Next
             Catch ex As Exception
                 Conn.Close()
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             End Try
         End If
     End Sub
@@ -535,6 +544,8 @@ Public Class userscontrol
                 Conn.Close()
             Catch
                 Conn.Close()
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                Exit Sub
             End Try
 
             Try
@@ -552,6 +563,7 @@ Public Class userscontrol
                 Next
             Catch ex As Exception
                 Conn.Close()
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             End Try
         End If
     End Sub
@@ -702,13 +714,15 @@ Public Class userscontrol
         On Error Resume Next
         If Not String.IsNullOrEmpty(Branche_Defult.Text) Then
 
-            Defult_BranchID.Text = DLookup("branch_id", "Branche_props", "Branche_copmpany_a='" & Branche_Defult.Text.Replace("'", "''") & "'")
+            Dim branchId As Object = DLookup("branch_id", "Branche_props", "Branche_copmpany_a='" & Branche_Defult.Text.Replace("'", "''") & "'")
+            If branchId Is Nothing OrElse IsDBNull(branchId) Then Defult_BranchID.Text = "" Else Defult_BranchID.Text = branchId.ToString
         End If
     End Sub
 
     Private Sub default_box_Leave(sender As Object, e As EventArgs) Handles default_box.Leave
         If Not String.IsNullOrEmpty(default_box.Text) Then
-            Defult_BoxID.Text = DLookup("ac_code", "acounts", "ac_name ='" & default_box.Text.Replace("'", "''") & "' and ac_kind='صندوق'")
+            Dim boxId As Object = DLookup("ac_code", "acounts", "ac_name ='" & default_box.Text.Replace("'", "''") & "' and ac_kind='صندوق'")
+            If boxId Is Nothing OrElse IsDBNull(boxId) Then Defult_BoxID.Text = "" Else Defult_BoxID.Text = boxId.ToString
         End If
     End Sub
 End Class

@@ -16,30 +16,33 @@ Public Class wared
         ListView2.Items.Clear()
         ' Conn must be closed on entry, as opening an open SqlConnection throws.
         Conn.Open()
-        Dim Sql1 As String = String.Empty
-        Dim Itmex As ListViewItem
-        ' The kind 'wared' must match the tbl_kind given to the note dialog in BtnNote_Click, or
-        ' new notes will not show here.
-        Sql1 = "SELECT * from notes where id_ky = @id_ky and tbl_kind='wared'"
-        sqlCmd1 = New SqlCommand(Sql1, Conn)
-        sqlCmd1.Parameters.AddWithValue("@id_ky", id_ky0.Text)
-        da1 = New SqlDataAdapter(sqlCmd1)
-        ds1 = New DataSet
-        da1.Fill(ds1, "Table")
-        Dim n As Integer = 0
-        For n = 0 To ds1.Tables(0).Rows.Count - 1
-            ' Slots 0 and 1 fill the zero-width columns, keeping both keys on each row unseen;
-            ' slot order must follow the column headers.
-            Dim items(10) As String
-            items(0) = ds1.Tables(0).Rows(n)("n_oto").ToString
-            items(1) = ds1.Tables(0).Rows(n)("id_ky").ToString
-            items(2) = ds1.Tables(0).Rows(n)("n_datetime").ToString
-            items(3) = ds1.Tables(0).Rows(n)("nots").ToString
-            items(4) = ds1.Tables(0).Rows(n)("emplo_name").ToString
-            Itmex = New ListViewItem(items)
-            ListView2.Items.Add(Itmex)
-        Next
-        Conn.Close()
+        Try
+            Dim Sql1 As String = String.Empty
+            Dim Itmex As ListViewItem
+            ' The kind 'wared' must match the tbl_kind given to the note dialog in BtnNote_Click, or
+            ' new notes will not show here.
+            Sql1 = "SELECT * from notes where id_ky = @id_ky and tbl_kind='wared'"
+            sqlCmd1 = New SqlCommand(Sql1, Conn)
+            sqlCmd1.Parameters.AddWithValue("@id_ky", id_ky0.Text)
+            da1 = New SqlDataAdapter(sqlCmd1)
+            ds1 = New DataSet
+            da1.Fill(ds1, "Table")
+            Dim n As Integer = 0
+            For n = 0 To ds1.Tables(0).Rows.Count - 1
+                ' Slots 0 and 1 fill the zero-width columns, keeping both keys on each row unseen;
+                ' slot order must follow the column headers.
+                Dim items(10) As String
+                items(0) = ds1.Tables(0).Rows(n)("n_oto").ToString
+                items(1) = ds1.Tables(0).Rows(n)("id_ky").ToString
+                items(2) = ds1.Tables(0).Rows(n)("n_datetime").ToString
+                items(3) = ds1.Tables(0).Rows(n)("nots").ToString
+                items(4) = ds1.Tables(0).Rows(n)("emplo_name").ToString
+                Itmex = New ListViewItem(items)
+                ListView2.Items.Add(Itmex)
+            Next
+        Finally
+            Conn.Close()
+        End Try
     End Sub
 
 

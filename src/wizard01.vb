@@ -110,9 +110,12 @@ Public Class wizard01
     ''' loses focus.
     ''' </summary>
     Private Sub p_year_Leave(sender As Object, e As EventArgs) Handles p_year.Leave
-        Me.n_year.Text = Val(Me.p_year.Text) + 1
-        Me.date_1.Text = CDate("31/12/" + Me.p_year.Text)
-        Me.date_2.Text = CDate("01/01/" + Me.n_year.Text)
+        Try
+            Me.n_year.Text = Val(Me.p_year.Text) + 1
+            Me.date_1.Text = CDate("31/12/" + Me.p_year.Text)
+            Me.date_2.Text = CDate("01/01/" + Me.n_year.Text)
+        Catch ex As InvalidCastException
+        End Try
     End Sub
 
     ''' <summary>

@@ -73,7 +73,7 @@ Public Class ad_box
 	''' </summary>
 	Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
-		If String.IsNullOrEmpty(Me.box_name.Text) Then
+		If String.IsNullOrWhiteSpace(Me.box_name.Text) Then
 			msgbox_f0("لا يمكن ترك اسم الصندوق فارغا ")
 			Exit Sub
 		End If

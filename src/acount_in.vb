@@ -215,7 +215,7 @@ Public Class acount_in
         Try
             ' An empty kind gives NULL from max; the check below treats a result of 1 as that
             ' case.
-            sql4 = ("SELECT max(ac_code) as id FROM acounts where ac_kind=@kind")
+            sql4 = ("SELECT max(CONVERT(BIGINT, ac_code)) as id FROM acounts where ac_kind=@kind")
 
 
             cmd4 = New SqlClient.SqlCommand(sql4, Conn)

@@ -14,7 +14,7 @@ Public Class acounts
         Dim kind As String = CStr(If(ac_kind.EditValue, ""))
         Dim code As Double = 0
         Try
-            Dim cmd As New SqlCommand("SELECT max(ac_code) as id FROM acounts where ac_kind=@kind", Conn)
+            Dim cmd As New SqlCommand("SELECT max(CONVERT(BIGINT, ac_code)) as id FROM acounts where ac_kind=@kind", Conn)
             cmd.Parameters.AddWithValue("@kind", kind)
             Conn.Open()
             code = Val(NZ(cmd.ExecuteScalar()))

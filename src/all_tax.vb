@@ -181,10 +181,10 @@ Public Class all_tax
                 date_from.Text = DateAdd(DateInterval.Day, -1, Date.Today)
                 date_to.Text = DateAdd(DateInterval.Day, -1, Date.Today)
             Case "الشهر الحالي"
-                ' The strings are built day-first and parsed by CDate, so these presets assume a
-                ' day-first culture. A 30-day month ends on day 30.
-                date_from.Text = CDate("01/" + Month(Date.Today).ToString.PadLeft(2, "0") + "/" & Year(Date.Today))
-                date_to.Text = CDate(Date.DaysInMonth(Date.Now.Year, Date.Now.Month) & "/" & Month(Date.Today).ToString.PadLeft(2, "0") + "/" & Year(Date.Today))
+                ' Built from today's year and month, so it holds in any culture. A 30-day month
+                ' ends on day 30.
+                date_from.Text = New Date(Date.Today.Year, Date.Today.Month, 1)
+                date_to.Text = New Date(Date.Today.Year, Date.Today.Month, Date.DaysInMonth(Date.Today.Year, Date.Today.Month))
             Case "العام الحالي"
                 date_from.Text = CDate("01/01/" & Year(Date.Today))
                 date_to.Text = CDate("31/12/" & Year(Date.Today))

@@ -33,10 +33,11 @@ Partial Public Class day_movment
         Else
             filter += "s_date <'" + f_date + "'"
         End If
-        ' LIKE with wildcards on both sides matches any box whose name contains the typed text. An
-        ' empty box name matches every box. Quotes are doubled so a name containing an apostrophe
-        ' still gives a valid filter.
-        filter += " and box_name like '%" & box_name0.Text.Replace("'", "''") & "%'"
+        ' An empty box name matches every box; a filled one must match exactly, as in the figures
+        ' of Button9. Quotes are doubled so a name containing an apostrophe still gives a valid
+        ' filter.
+        Dim box_filter As String = If(box_name0.Text = "", " and box_name like '%%'", " and box_name ='" & box_name0.Text.Replace("'", "''") & "'")
+        filter += box_filter
 
         ' This is the only total not passed through NZ.
         box1.Text = Dsum("raseed", "harakat", filter)
@@ -45,7 +46,7 @@ Partial Public Class day_movment
         ' Both ends are inclusive, so rows dated on the start day and on the end day are counted.
         filter2 += " s_date >='" + f_date + "' and  s_date <='" + t_date + "'"
 
-        filter2 += " and box_name like '%" & box_name0.Text.Replace("'", "''") & "%'"
+        filter2 += box_filter
         box2.Text = NZ(Dsum("raseed", "harakat", filter2 & " and ss_kind ='بيع' "))
         box3.Text = NZ(Dsum("raseed", "harakat", filter2 & " and ss_kind ='مرتجع بيع' "))
 

@@ -61,8 +61,9 @@ Public Class ReportsMenuTests
             Invoice("f_purch", "R9-D3", day, "09602", 100, 15, 115, 1, box:=Box)
             db.Exec("INSERT INTO kabd (id_ky, s_code, s_date, ac_code, ac_name, box_name, amount0, branch_id, yr) VALUES ('R9-D4', 96001, @d, '09601', N'عميل', @box, 70, 1, 2026)", "@d", day, "@box", Box)
             db.Exec("INSERT INTO sarf (id_ky, s_code, s_date, ac_code, ac_name, box_name, amount, s_kind, branch_id, yr) VALUES ('R9-D5', 96001, @d, '09602', N'مورد', @box, 25, N'مصروفات عمومية وإدارية', 1, 2026)", "@d", day, "@box", Box)
-            ' The same day in another box does not count.
+            ' The same day in other boxes does not count, nor in one whose name holds this box's name.
             Invoice("f_sale", "R9-D6", day, "09601", 999, 0, 999, 1)
+            Invoice("f_sale", "R9-D7", day, "09601", 888, 0, 888, 1, box:=Box & " 2")
 
             LoginTests.Login("admin", "123")
             Main.تقريرالحركةاليوميةToolStripMenuItem.PerformClick()

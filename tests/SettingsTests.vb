@@ -188,9 +188,14 @@ Public Class SettingsTests
             g.Button10.PerformClick()
             Ui.Pump()
             Assert.Equal("msgbox_f: لا يمكن حذف هذا الصندوق لوجود حركات تمت عليه", Ui.Last())
+            ' Also once the selection is cleared: the remembered box is the one checked.
+            Ui.Answer3 = DialogResult.Yes
+            g.box_list.SelectedItems.Clear()
+            g.Button10.PerformClick()
+            Ui.Pump()
+            Assert.Equal("msgbox_f: لا يمكن حذف هذا الصندوق لوجود حركات تمت عليه", Ui.Last())
             Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM acounts WHERE ac_code=@c", "@c", code)))
             db.Exec("DELETE FROM kabd WHERE id_ky=N'set-k1'")
-            Ui.Answer3 = DialogResult.Yes
             SelectRow(g.box_list, 2, code)
             g.Button10.PerformClick()
             Ui.Pump()
@@ -264,6 +269,7 @@ Public Class SettingsTests
             uc.default_box.Text = "الصندوق الرئيسي"
             Ui.Raise(uc.default_box, "OnLeave")
             uc.a04.Checked = True
+            uc.h_aten.Checked = True
             Ui.Said.Clear()
             Click(uc.Button2)
             Assert.Contains("msgbox_save2: تم الحفظ  بنجاح ", Ui.Said)
@@ -273,6 +279,9 @@ Public Class SettingsTests
             Assert.Equal("1201", db.Scalar("SELECT BoxID FROM UserBox WHERE User_ID=@i", "@i", id).ToString)
             Assert.Equal(yr, db.Scalar("SELECT yr FROM user_year WHERE User_ID=@i", "@i", id).ToString)
             Assert.Contains(g.users_list.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(1).Text = "set_user")
+            Assert.True(CBool(db.Scalar("SELECT h_aten FROM users WHERE U_username='set_user'")))
+            ' Off again, so that the login below starts no alerts timer in the tests.
+            db.Exec("UPDATE users SET h_aten=0 WHERE U_username='set_user'")
             g.Close()
             ' The new user logs in.
             F.g_mainform.Hide()
@@ -415,8 +424,16 @@ Public Class SettingsTests
             Assert.Equal(db.Scalar("SELECT Branche_copmpany_a FROM Branche_props WHERE branch_id=1"), bp.Branche_copmpany_a.Text)
             Assert.False(bp.Button1.Enabled)
             Click(bp.Button17)
-            ' Delete the new branch.
+            ' A receipt in the branch keeps it, also once the selection is cleared.
             Ui.Answer3 = DialogResult.Yes
+            db.Exec("INSERT INTO kabd (id_ky, s_code, s_date, ac_code, ac_name, box_name, amount0, branch_id, yr) VALUES (N'set-b1', 96102, @d, N'1201', N'x', N'x', 5, @b, @y)",
+                    "@d", Date.Today, "@b", id, "@y", Year(Date.Today))
+            SelectRow(ab.ListView1, 1, CStr(id))
+            ab.ListView1.SelectedItems.Clear()
+            Click(ab.Button1)
+            Assert.Equal("msgbox_f: لا يمكن حذف هذا الفرع لوجود حركات تمت عليه", Ui.Last())
+            db.Exec("DELETE FROM kabd WHERE id_ky=N'set-b1'")
+            ' Delete the new branch.
             SelectRow(ab.ListView1, 1, CStr(id))
             Click(ab.Button1)
             Assert.Equal("msgbox_save2: تم حذف الفرع الذي اخترته", Ui.Last())
@@ -425,6 +442,7 @@ Public Class SettingsTests
             Click(ab.Button10)
         Finally
             Ui.Answer3 = DialogResult.No
+            db.Exec("DELETE FROM kabd WHERE id_ky=N'set-b1'")
             db.Exec("DELETE FROM Branche_props WHERE branch_id=@b", "@b", id)
             db.Exec("DELETE FROM kinds_frist_r WHERE branch_id=@b", "@b", id)
             Ui.CloseAll()

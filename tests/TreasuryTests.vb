@@ -413,6 +413,9 @@ Public Class TreasuryTests
         Try
             Seed()
             SeedMovements()
+            ' A receipt of last year dated inside the range is left out of the list and of the totals alike.
+            Receipt("TR-M7", 97208, New Date(yr, 2, 12), Cust, BoxA, 77)
+            db.Exec("UPDATE kabd SET yr=@y WHERE id_ky='TR-M7'", "@y", yr - 1)
             Main.كشفحسابصندوقمنالحركاتToolStripMenuItem.PerformClick()
             Ui.Pump()
             Dim h = Fm.kashf_h_Box

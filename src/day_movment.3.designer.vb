@@ -1,4 +1,0 @@
-Partial Class day_movment
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -8,7 +8,7 @@ Public Class All_Attention
     Dim ds As DataSet
     Dim CON As New ClassConvertNO
     Dim dsa As New DataSet
-    Private Sub all_acounts_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub All_Attention_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ds = New DataSet
         dsa = New DataSet
     End Sub

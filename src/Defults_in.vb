@@ -1,13 +1,13 @@
 Imports System.Data.SqlClient
 Imports DevExpress.XtraEditors
 Public Class Defults_in
-    Private Sub all_acounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Defults_in_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        fill_all_acounts()
+        fill_choices()
 
     End Sub
 
-    Sub fill_all_acounts()
+    Sub fill_choices()
         ListView1.Items.Clear()
 
         Conn.Open()

@@ -36,7 +36,7 @@ Public Class DocsImage
         End Try
     End Sub
 
-    Private Sub main01_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub DocsImage_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         On Error Resume Next
     End Sub
 

@@ -15,7 +15,7 @@ Public Class acount_in
     ''' <summary>
     ''' Branches are loaded first because fill_all_acounts reads branch_id0.
     ''' </summary>
-    Private Sub all_acounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub acount_in_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Mod2.ComboBoxData_non_fasl_Bransh(BrancheName0, branch_id0)
         Call fill_all_acounts()
         s1.Focus()

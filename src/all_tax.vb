@@ -14,7 +14,7 @@ Public Class all_tax
     ''' A user of level "مستخدم" who holds none of u_s01, u_s05 or u_s17 is stopped here, and all
     ''' later setup is skipped, so ds stays Nothing.
     ''' </summary>
-    Private Sub all_acounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub all_tax_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If u_level = "مستخدم" And Not u_s01 And Not u_s05 And Not u_s17 Then
             msgbox_f0("عفوا يا سيد : " + My.Settings.user_in + "  ليس لديك صلاحية")
             Exit Sub

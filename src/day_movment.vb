@@ -9,7 +9,7 @@ Partial Public Class day_movment
     ''' Fills the branch, cash-box, sales-rep and user lists, then hides the fields this user or
     ''' branch may not see.
     ''' </summary>
-    Private Sub all_acounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub day_movment_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ComboBoxData_non_fasl_Bransh(BrancheName0, branch_id0)
         ComboBoxData_non(box_name0, "acounts", "ac_name", "ac_kind='صندوق'", "ac_name")
         ComboBoxData(mandop0, "acounts", "ac_name", "ac_kind like'%مندوب مبيعات%'", "ac_name")

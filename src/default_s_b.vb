@@ -1,6 +1,6 @@
 Public Class default_s_b
 
-    Private Sub f_sale_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub default_s_b_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ComboBoxData(stor_name, "stors", "stor_name", "stor_name like'%%'", "stor_name")
         ComboBoxData(box_name, "box", "box_name", "box_name like'%%'", "box_name")
 

@@ -1,5 +1,5 @@
 Public Class doff
-    Private Sub all_acounts_Load(ByVal s As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub doff_Load(ByVal s As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
     Public Sub t_Open_doff()

@@ -128,6 +128,6 @@ Public Class kashf_h_Box
         acount_in.s1.Focus()
     End Sub
 
-    Private Sub kashf_h_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub kashf_h_Box_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
 End Class

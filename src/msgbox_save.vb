@@ -4,7 +4,7 @@ Public Class msgbox_save
         End
     End Sub
 
-    Private Sub intro_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub msgbox_save_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs)

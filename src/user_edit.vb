@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.IO
 Public Class user_edit
 
-    Private Sub LoginForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub user_edit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ComboBoxData_non2(user_d, "users", "U_username", "U_username")
     End Sub
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)

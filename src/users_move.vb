@@ -4,7 +4,7 @@ Public Class users_move
     Dim cmd As SqlCommand
     Dim da As SqlDataAdapter
     Dim ds As DataSet
-    Private Sub all_acounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub users_move_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         o_Branch0.Text = "1"
         Mod2.ComboBoxData_non2(user0, "audit", "o_user", "o_user")
         Mod2.ComboBoxData_non2(o_form0, "audit", "o_form", "o_form")
@@ -21,7 +21,7 @@ Public Class users_move
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Me.Close()
     End Sub
-    Public Sub fill_all_sale()
+    Public Sub fill_audit()
         ListView1.Items.Clear()
         If Not IsDate(date_from.Text) OrElse Not IsDate(date_to.Text) Then
             MsgBox("تاريخ غير صالح")
@@ -92,7 +92,7 @@ Public Class users_move
         mod_main.Conn.Close()
     End Sub
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
-        fill_all_sale()
+        fill_audit()
     End Sub
 
     Private Sub ListView1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView1.SelectedIndexChanged

@@ -646,19 +646,19 @@ Public Class userscontrol
 
     Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
         Defults_in.Tkind.Text = "Branch"
-        Defults_in.fill_all_acounts()
+        Defults_in.fill_choices()
         Defults_in.Show()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Defults_in.Tkind.Text = "Box"
-        Defults_in.fill_all_acounts()
+        Defults_in.fill_choices()
         Defults_in.Show()
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs)
         Defults_in.Tkind.Text = "Stor"
-        Defults_in.fill_all_acounts()
+        Defults_in.fill_choices()
         Defults_in.Show()
     End Sub
 

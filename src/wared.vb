@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 
 Public Class wared
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub wared_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

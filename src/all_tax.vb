@@ -162,7 +162,6 @@ Public Class all_tax
 
     Private Sub DTP2_ValueChanged(sender As Object, e As EventArgs) Handles DTP2.ValueChanged
         date_to.Text = DTP2.Text
-        date_to.Text = DTP2.Text
     End Sub
 
     ''' <summary>

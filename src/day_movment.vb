@@ -61,7 +61,6 @@ Partial Public Class day_movment
 
     Private Sub DTP2_ValueChanged(sender As Object, e As EventArgs) Handles DTP2.ValueChanged
         date_to.Text = DTP2.Text
-        date_to.Text = DTP2.Text
     End Sub
 
     Private Sub reng_SelectedIndexChanged(sender As Object, e As EventArgs) Handles reng.SelectedIndexChanged

@@ -176,7 +176,6 @@ Public Class pass
                     u_s29 = CBool(rea("s29").ToString)
                     u_s30 = CBool(rea("s30").ToString)
                     u_s31 = CBool(rea("s31").ToString)
-                    u_s31 = CBool(rea("s31").ToString)
                     u_d01 = CBool(rea("d01").ToString)
                     u_d11 = CBool(rea("d11").ToString)
                     u_d12 = CBool(rea("d12").ToString)

@@ -33,11 +33,8 @@ Partial Public Class day_movment
         Else
             filter += "s_date <'" + f_date + "'"
         End If
-        ' An empty box name matches every box; a filled one must match exactly, as in the figures
-        ' of Button9. Quotes are doubled so a name containing an apostrophe still gives a valid
-        ' filter.
-        Dim box_filter As String = If(box_name0.Text = "", " and box_name like '%%'", " and box_name ='" & box_name0.Text.Replace("'", "''") & "'")
-        filter += box_filter
+        ' The chosen box only, as in the figures of Button9 (box_criteria).
+        filter += box_criteria()
 
         ' This is the only total not passed through NZ.
         box1.Text = Dsum("raseed", "harakat", filter)
@@ -46,7 +43,7 @@ Partial Public Class day_movment
         ' Both ends are inclusive, so rows dated on the start day and on the end day are counted.
         filter2 += " s_date >='" + f_date + "' and  s_date <='" + t_date + "'"
 
-        filter2 += box_filter
+        filter2 += box_criteria()
         box2.Text = NZ(Dsum("raseed", "harakat", filter2 & " and ss_kind ='بيع' "))
         box3.Text = NZ(Dsum("raseed", "harakat", filter2 & " and ss_kind ='مرتجع بيع' "))
 
@@ -62,6 +59,20 @@ Partial Public Class day_movment
         ' "#.00" writes 0 as ".00" and 12.5 as "12.50".
         box8.Text = (Val(box1.Text) + Val(box2.Text) + Val(box3.Text) + Val(box4.Text) + Val(box5.Text) + Val(box6.Text) + Val(box7.Text)).ToString("#.00")
     End Sub
+
+    ''' <summary>
+    ''' The box_name criterion as literal text for Dcount and Dsum: every box when box_name0 is
+    ''' empty, else that box exactly. Quotes are doubled so a name containing an apostrophe still
+    ''' gives a valid filter.
+    ''' </summary>
+    Private Function box_criteria() As String
+        Return If(box_name0.Text = "", " and box_name like '%%'", " and box_name ='" & box_name0.Text.Replace("'", "''") & "'")
+    End Function
+
+    ''' <summary>The same criterion on column col, against the @box_name parameter.</summary>
+    Private Function box_param(col As String) As String
+        Return If(box_name0.Text = "", " and " & col & " like '%' + @box_name + '%'", " and " & col & " = @box_name")
+    End Function
 
     ''' <summary>
     ''' Copies the on-screen figures into a new mov_rep and opens its preview. Nothing is

@@ -40,15 +40,8 @@ Partial Public Class day_movment
 
         ' An empty box name selects every box with a non-null box_name; a filled box name must
         ' match exactly. The same rule holds for every box_name filter below.
-        Dim txt_box As String = ""
-        Dim box_q As String = ""
-        If String.IsNullOrEmpty(box_name0.Text) Then
-            txt_box = " and box_name like '%%'"
-            box_q = " and box_name like '%' + @box_name + '%'"
-        Else
-            txt_box = " and box_name ='" & box_name0.Text.Replace("'", "''") & "'"
-            box_q = " and box_name = @box_name"
-        End If
+        Dim txt_box As String = box_criteria()
+        Dim box_q As String = box_param("box_name")
         g1.Text = Dcount("oto", "kabd", "s_date >='" & S_DATE & "' and  s_date <='" & E_DATE & "'" & txt_b1 & txt_box)
         ' kabd is totalled on amount0 while sarf below is totalled on amount; the column name
         ' differs per table.
@@ -866,11 +859,7 @@ Partial Public Class day_movment
             q &= " and s_kind ='مصروفات عمومية وإدارية'"
             ' The sarf columns are qualified here; the branch filter that follows uses the same
             ' empty-or-exact rule as elsewhere.
-            If String.IsNullOrEmpty(box_name0.Text) Then
-                q &= " and sarf.box_name like '%' + @box_name + '%'"
-            Else
-                q &= " and sarf.box_name = @box_name"
-            End If
+            q &= box_param("sarf.box_name")
             If String.IsNullOrEmpty(branch_id0.Text) Then
                 q = q & " and branch_id like '%' + @branch_id + '%'"
             ElseIf Not String.IsNullOrEmpty(branch_id0.Text) Then

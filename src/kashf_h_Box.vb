@@ -96,13 +96,13 @@ Public Class kashf_h_Box
             ' the parameterized query above.
             Dim box_name As String = ac_name.Text.Replace("'", "''")
             Dim yr_cond As String = ""
-            If GlobalVariables.General_u_fasl = ("True") Then yr_cond = " and yr ='" & GlobalVariables.curnt_year & "'"
+            If GlobalVariables.General_u_fasl Then yr_cond = " and yr ='" & GlobalVariables.curnt_year & "'"
             n1 = Dsum("amount0", "harakat2", "box_name= '" & box_name & "' and s_date >='" & from_ddate & "' and  s_date <='" & to_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & yr_cond)
             n2 = Dsum("amount", "harakat2", "box_name= '" & box_name & "' and s_date >='" & from_ddate & "' and  s_date <='" & to_ddate & "'and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & yr_cond)
             ' Opening totals cover every movement of this box and branch dated before the start
-            ' date.
-            t1 = Dsum("amount0", "harakat2", "box_name= '" & box_name & "' and s_date <'" & from_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & If(GlobalVariables.General_u_fasl, " and yr ='" & GlobalVariables.curnt_year & "'", ""))
-            t2 = Dsum("amount", "harakat2", "box_name= '" & box_name & "' and s_date <'" & from_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & If(GlobalVariables.General_u_fasl, " and yr ='" & GlobalVariables.curnt_year & "'", ""))
+            ' date, within curnt_year when years are kept apart (yr_cond), as the period totals.
+            t1 = Dsum("amount0", "harakat2", "box_name= '" & box_name & "' and s_date <'" & from_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & yr_cond)
+            t2 = Dsum("amount", "harakat2", "box_name= '" & box_name & "' and s_date <'" & from_ddate & "' and branch_id ='" & GlobalVariables.c_Branch_Id & "'" & yr_cond)
             CType(rpt1.a1, XRFieldEmbeddableControl).Text = CStr(t1)
             CType(rpt1.a2, XRFieldEmbeddableControl).Text = CStr(t2)
             CType(rpt1.m1, XRFieldEmbeddableControl).Text = CStr(n1 + t1)

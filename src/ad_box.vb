@@ -205,6 +205,7 @@ Public Class ad_box
 					msgbox_save2n("تم التعديل بنجاح  ")
 					Me.Close()
 				End If
+				Conn.Close()
 			Catch ex As Exception
 				msgbox_f0("1" & "حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى An unknown error occurred while storing the data. Please check and try again ")
 				Conn.Close()

@@ -197,11 +197,17 @@ Public Class SettingsTests
             Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM acounts WHERE ac_code=@c", "@c", code)))
             db.Exec("DELETE FROM kabd WHERE id_ky=N'set-k1'")
             SelectRow(g.box_list, 2, code)
+            g.Button9.PerformClick()
+            Ui.Pump()
+            b = F.ad_box
             g.Button10.PerformClick()
             Ui.Pump()
             Assert.Equal("msgbox_f: تم حذف الصندوق الذي اخترته", Ui.Last())
             Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM acounts WHERE ac_code=@c", "@c", code)))
             Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM sub_acounts WHERE ac_code=@c", "@c", code)))
+            ' An edit still open on the deleted box saves nothing and leaves the connection usable for the list.
+            b.Button3.PerformClick()
+            Ui.Pump()
             Assert.DoesNotContain(g.box_list.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(1).Text = name)
         Finally
             Ui.Answer3 = DialogResult.No

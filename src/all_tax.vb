@@ -322,6 +322,10 @@ Public Class all_tax
     ''' code.
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        If List1.CheckedItems.Count < 1 Then
+            msgbox_f0("يجب اختيار فئة سندات واحده على الأقل لعرض التقرير")
+            Exit Sub
+        End If
         Dim tax = New tax_inv
         tax.Pic.Image = DLookup2streem("Branche_logo", "Branche_props")
         '---------------------------------------

@@ -157,10 +157,14 @@ Public Class ReportsMenuTests
             f.Button9.PerformClick()
             Assert.Equal({"المبيعات الخاضعة للنسبة صفر"}, f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text))
 
-            ' No document kind chosen: refused with the code's message.
+            ' No document kind chosen: the list and the return are refused with the code's message.
             For i = 0 To f.List1.Items.Count - 1
                 f.List1.SetItemChecked(i, False)
             Next
+            f.Button7.PerformClick()
+            Ui.Pump()
+            Assert.Empty(Application.OpenForms.OfType(Of ReportPreviewForm)())
+            Assert.Equal("msgbox_f: يجب اختيار فئة سندات واحده على الأقل لعرض التقرير", Ui.Last())
             f.Button9.PerformClick()
             Assert.Equal("msgbox_f: يجب اختيار فئة سندات واحده على الأقل لعرض التقرير", Ui.Last())
             ' An invalid date is refused when the box is left.

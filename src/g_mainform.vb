@@ -555,7 +555,7 @@ Public Class g_mainform
     End Sub
 
     ''' <summary>
-    ''' Uses the same query and bindings as print_list2. Only the title text differs.
+    ''' Uses the same bindings as print_list2, over the sales representatives' accounts.
     ''' </summary>
     Public Sub print_list3()
         Try
@@ -573,9 +573,9 @@ Public Class g_mainform
 
             st = "SELECT * from safi_maden "
             If General_u_fasl = "True" Then
-                st = st & "where  Branch_Id=@Branch_Id and  yr=@yr and ac_kind = 'مورد'"
+                st = st & "where  Branch_Id=@Branch_Id and  yr=@yr and ac_kind = 'مندوب مبيعات'"
             Else
-                st = st & "where  Branch_Id=@Branch_Id and ac_kind = 'مورد'"
+                st = st & "where  Branch_Id=@Branch_Id and ac_kind = 'مندوب مبيعات'"
             End If
             st = st & " ORDER BY  ac_code "
 

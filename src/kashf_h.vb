@@ -229,6 +229,7 @@ Public Class kashf_h
             da.SelectCommand.Parameters.AddWithValue("@mandop", Me.ac_name.Text)
             ds.Clear()
             da.Fill(ds, "kashf")
+            Conn.Close()
             Rpt.DataAdapter = da
             Rpt.DataMember = "kashf"
             Rpt.DataSource = ds
@@ -299,6 +300,7 @@ Public Class kashf_h
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Conn.Close()
         End Try
 
 

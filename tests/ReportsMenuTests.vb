@@ -165,6 +165,7 @@ Public Class ReportsMenuTests
             Ui.Pump()
             Assert.Empty(Application.OpenForms.OfType(Of ReportPreviewForm)())
             Assert.Equal("msgbox_f: يجب اختيار فئة سندات واحده على الأقل لعرض التقرير", Ui.Last())
+            Ui.Said.Clear()
             f.Button9.PerformClick()
             Assert.Equal("msgbox_f: يجب اختيار فئة سندات واحده على الأقل لعرض التقرير", Ui.Last())
             ' An invalid date is refused when the box is left.
